@@ -1,0 +1,102 @@
+Imports FirebirdSql.Data.FirebirdClient
+
+Public Class frmLaenderliste
+    Private Sub cmdSchliessen_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub frmLaenderliste_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Dim n As Integer
+        Dim l As String
+
+        FBFillDataset("LAENDER", 100, "", "", "", Nothing, Nothing)
+        ' Table names are matched without regard to case, so "LAender" finds the LAENDER table.
+        dgvLaender.DataSource = FBDataset.Tables("LAender")
+
+        For n = 0 To dgvLaender.Columns.Count - 1
+            l = UCase(dgvLaender.Columns(n).Name)
+            If (l = "ID" Or l = "ISTMELDELAND") Then
+                dgvLaender.Columns(n).Visible = False 'ID-SPALTE AUSBLENDEN
+            Else
+                dgvLaender.Columns(n).Visible = True
+            End If
+        Next n
+
+        ' The integer column is swapped for a checkbox column of the same name and
+        ' DataPropertyName, so it stays bound to ISTMELDELAND.
+        dgvLaender.Columns.Remove("ISTMELDELAND")
+
+        Dim CB As New DataGridViewCheckBoxColumn
+        CB.DataPropertyName = "ISTMELDELAND"
+        CB.HeaderText = "Meldeland ?"
+        CB.Name = "ISTMELDELAND"
+
+        ' Ticking writes 1 and unticking writes 0 back to the table.
+        CB.TrueValue = 1
+        CB.FalseValue = 0
+
+        dgvLaender.Columns.Add(CB)
+        dgvLaender.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+
+        ' New countries come only from cmdNeu. Rows deleted with the Delete key reach the database
+        ' only when the window is closed.
+        dgvLaender.AllowUserToAddRows = False
+        dgvLaender.AllowUserToDeleteRows = True
+        dgvLaender.AllowUserToOrderColumns = True
+        dgvLaender.AllowUserToResizeColumns = True
+        dgvLaender.AllowUserToResizeRows = True
+        dgvLaender.RowHeadersVisible = True
+        dgvLaender.MultiSelect = False
+        dgvLaender.AlternatingRowsDefaultCellStyle.BackColor = Color.FromArgb(255, 192, 192)
+        dgvLaender.Sort(dgvLaender.Columns("ISOKENNZ"), System.ComponentModel.ListSortDirection.Ascending)
+    End Sub
+
+    Private Sub cmdNeu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNeu.Click
+        Dim D_Info As String = ""
+        Dim sqltext As String = ""
+        Dim cmd As FbCommand
+
+        D_Info = InputBox("Geben Sie den Namen des Landes ein.", "Land?", "", -1, -1)
+        ' Cancel and an empty entry both return "", so nothing is inserted.
+        If D_Info = "" Then Exit Sub
+
+        ' Grid edits are written first, so they are not lost when the table is reloaded below.
+        FBDataAdapter(100).UpdateCommand = New FbCommandBuilder(FBDataAdapter(100)).GetUpdateCommand
+        FBDataAdapter(100).Update(FBDataset, "LAENDER")
+
+        sqltext = "INsert into LAENDER (BEZ) values (@BEZ);"
+        cmd = New FbCommand(sqltext, FB_Tabellen)
+        cmd.Parameters.AddWithValue("@BEZ", D_Info)
+        Dim result = FBExecuteQueryWithParameter(cmd).Result
+        cmd.Dispose()
+
+        FBFillDataset("LAENDER", 100, "", "", "", Nothing, Nothing)
+        dgvLaender.DataSource = FBDataset.Tables("LAender")
+    End Sub
+
+    Private Sub cmdloeschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdloeschen.Click
+        MessageBox.Show("Zum Löschen eines Landes die Zeile markieren und die Entfernen Taste drücken.", "Löschen:", _
+                        MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, 0, False)
+
+    End Sub
+
+    Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
+
+        Cursor.Current = Cursors.WaitCursor
+
+        FBDataAdapter(100).UpdateCommand = New FbCommandBuilder(FBDataAdapter(100)).GetUpdateCommand
+        FBDataAdapter(100).Update(FBDataset, "LAENDER")
+
+        FBFormulardatenSavePure_Tabname(Me, "BPPARAMETER", 1, Nothing)
+
+        frmHauptform.HauptformMenueDarstellung(True)
+
+
+        Threading.Thread.Sleep(500)
+
+        Cursor.Current = Cursors.Default
+        Close()
+
+    End Sub
+
+End Class
