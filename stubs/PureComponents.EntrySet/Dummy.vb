@@ -1,0 +1,2 @@
+Public Class Dummy
+End Class
