@@ -216,8 +216,8 @@ Public Class FrmFeedback
 
         If DGVProtokolle.Rows.Count > 0 Then
             For Each row As DataGridViewRow In DGVProtokolle.Rows
-                ' Checked boxes store 1 (TrueValue), unchecked ones 0 (FalseValue).
-                If CInt(row.Cells(0).Value) = 1 Then
+                ' The ticked state as shown, also for a box just clicked and not yet committed (Mono stores True, not TrueValue 1).
+                If CBool(row.Cells(0).EditedFormattedValue) Then
                     i += 1
                     'Key kann nicht 2x vorhanden sein - arbeitet wie eine DICTIONARY -
                     protokollList.Add(row.Cells(1).Value, 1)

@@ -83,7 +83,7 @@ Public Class frmEinstAllgemein
     End Sub
 
     Private Sub cmdStammdaten_Click(sender As System.Object, e As System.EventArgs) Handles cmdStammdaten.Click
-        Open_Form_by_Name("frmStammdaten")
+        Open_Form_by_Name("frmLaenderliste")
     End Sub
 
     Private Sub cmdFBDBView_Click(sender As System.Object, e As System.EventArgs) Handles cmdFBDBView.Click

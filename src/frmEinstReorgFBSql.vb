@@ -47,10 +47,10 @@ Public Class FrmEinstReorgFBSql
             Dim s As String
             s = myrow(0).ToString.Trim
             ' Firebird system relations carry a $ in their name (RDB$…, MON$…), so only the
-            ' database's own tables are listed. Items keep the padding of the CHAR column; the
-            ' query builders below trim it.
+            ' database's own tables are listed. Items are trimmed of the CHAR column's padding, so the
+            ' export file is named <table>.csv.
             If InStr(s, "$") = 0 Then
-                LBox_FBsqltabellen.Items.Add(myrow(0).ToString)
+                LBox_FBsqltabellen.Items.Add(s)
             End If
         Next
 
@@ -224,9 +224,9 @@ Public Class FrmEinstReorgFBSql
         Dim SQLStringArray() As String
         Dim SQLString As String
 
-        ' The string argument becomes its first character, so the text is split on the carriage
-        ' return. The loop then removes the line feed left at the start of each following piece.
-        SQLStringArray = txtSQLStatement.Text.Split(vbNewLine)
+        ' The text is split on the line feed, which ends a line under Windows (CR LF) and Mono (LF
+        ' only). The loop then removes the carriage return left at the end of each piece.
+        SQLStringArray = txtSQLStatement.Text.Split(vbLf)
 
         For i As Integer = 0 To SQLStringArray.Length - 1
             SQLStringArray(i) = Replace(SQLStringArray(i), vbCr, "")

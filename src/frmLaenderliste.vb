@@ -9,7 +9,9 @@ Public Class frmLaenderliste
         Dim n As Integer
         Dim l As String
 
-        FBFillDataset("LAENDER", 100, "", "", "", Nothing, Nothing)
+        ' Sorted by the ISO code in the query, not in the grid: under Mono a grid sorted on a column
+        ' copies an edit of that column into the rows it moves past.
+        FBFillDataset("LAENDER", 100, "", "", "ISOKENNZ", Nothing, Nothing)
         ' Table names are matched without regard to case, so "LAender" finds the LAENDER table.
         dgvLaender.DataSource = FBDataset.Tables("LAender")
 
@@ -48,7 +50,6 @@ Public Class frmLaenderliste
         dgvLaender.RowHeadersVisible = True
         dgvLaender.MultiSelect = False
         dgvLaender.AlternatingRowsDefaultCellStyle.BackColor = Color.FromArgb(255, 192, 192)
-        dgvLaender.Sort(dgvLaender.Columns("ISOKENNZ"), System.ComponentModel.ListSortDirection.Ascending)
     End Sub
 
     Private Sub cmdNeu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNeu.Click
@@ -61,6 +62,7 @@ Public Class frmLaenderliste
         If D_Info = "" Then Exit Sub
 
         ' Grid edits are written first, so they are not lost when the table is reloaded below.
+        Me.BindingContext(dgvLaender.DataSource).EndCurrentEdit()
         FBDataAdapter(100).UpdateCommand = New FbCommandBuilder(FBDataAdapter(100)).GetUpdateCommand
         FBDataAdapter(100).Update(FBDataset, "LAENDER")
 
@@ -70,8 +72,8 @@ Public Class frmLaenderliste
         Dim result = FBExecuteQueryWithParameter(cmd).Result
         cmd.Dispose()
 
-        FBFillDataset("LAENDER", 100, "", "", "", Nothing, Nothing)
-        dgvLaender.DataSource = FBDataset.Tables("LAender")
+        ' Reloading gives a new table, so the columns, the check box and the sort are set up again.
+        frmLaenderliste_Load(sender, e)
     End Sub
 
     Private Sub cmdloeschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdloeschen.Click
@@ -84,6 +86,8 @@ Public Class frmLaenderliste
 
         Cursor.Current = Cursors.WaitCursor
 
+        ' The row being edited is committed first; otherwise its last change would not be saved.
+        Me.BindingContext(dgvLaender.DataSource).EndCurrentEdit()
         FBDataAdapter(100).UpdateCommand = New FbCommandBuilder(FBDataAdapter(100)).GetUpdateCommand
         FBDataAdapter(100).Update(FBDataset, "LAENDER")
 

@@ -145,6 +145,7 @@ Public Class frmLogin
                 Protokoll.WriteEntry("Das Programm wurde beendet.", 999)
                 Protokoll.Close()
                 Me.Close()
+                Exit Sub
             Else
                 Protokoll.WriteEntry("Das Programm startet im DEMO Modus - das wurde bestätigt.", 999)
             End If

@@ -160,17 +160,15 @@ Partial Public Class frmStatus
         Vorgangart3 = FBGetDataSQLInteger("Vorgangart3", "BPPARAMETER", 0)
         Vorgangart4 = FBGetDataSQLInteger("Vorgangart4", "BPPARAMETER", 0)
         sGeschaeftsart = FBGetDataSQLString("Geschaeftsart1", "BPPARAMETER", 0)
-        ' The stored value must start with a numeric code followed by a space, for example "11
-        ' Kauf" gives 11. Without a space InStr returns 0 and Strings.Left gets length -1, which
-        ' throws. Text before the space that is not numeric fails the implicit conversion to
-        ' Integer.
-        GEschaeftsart1 = Strings.Left(sGeschaeftsart, InStr(sGeschaeftsart, " ") - 1)
+        ' The stored value starts with the numeric code, for example "11 Kauf" gives 11. An empty
+        ' value (a slot without Geschäftsart) gives 0.
+        GEschaeftsart1 = Val(sGeschaeftsart)
         sGeschaeftsart = FBGetDataSQLString("Geschaeftsart2", "BPPARAMETER", 0)
-        GEschaeftsart2 = Strings.Left(sGeschaeftsart, InStr(sGeschaeftsart, " ") - 1)
+        GEschaeftsart2 = Val(sGeschaeftsart)
         sGeschaeftsart = FBGetDataSQLString("Geschaeftsart3", "BPPARAMETER", 0)
-        GEschaeftsart3 = Strings.Left(sGeschaeftsart, InStr(sGeschaeftsart, " ") - 1)
+        GEschaeftsart3 = Val(sGeschaeftsart)
         sGeschaeftsart = FBGetDataSQLString("Geschaeftsart4", "BPPARAMETER", 0)
-        GEschaeftsart4 = Strings.Left(sGeschaeftsart, InStr(sGeschaeftsart, " ") - 1)
+        GEschaeftsart4 = Val(sGeschaeftsart)
 
         ' This counts the enabled checks, giving 0 to 4. With 0 the run stops before any worker
         ' starts.
@@ -350,10 +348,14 @@ Partial Public Class frmStatus
                 Meldung = "Es gab Fehler bei einigen Artikeln / Vorgängen." & vbCrLf
                 Meldung = Meldung & "Bitte prüfen Sie das Fehlerprotokoll."
                 MessageBox.Show(Meldung, "Fehler gefunden", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, 0, False)
-                ' Opens the report with the program associated with .txt files.
+                ' Opens the report with the program associated with .txt files; without one the
+                ' report just stays in the folder.
                 psi.FileName = Dateiname
                 psi.WindowStyle = ProcessWindowStyle.Normal
-                System.Diagnostics.Process.Start(psi)
+                Try
+                    System.Diagnostics.Process.Start(psi)
+                Catch ex As Exception
+                End Try
 
 
             End If

@@ -276,7 +276,7 @@ Partial Public Class frmStatus
         worker.ReportProgress(0, WorkerHelper)
 
         'Jede Vorgangart muss geprüft werden
-        For j = 1 To Vorgangmaxanzahl
+        For j = 1 To 4
 
             Select Case j
                 Case 1
@@ -319,7 +319,7 @@ Partial Public Class frmStatus
                 BPVorgangarchiv.SetKey()
                 BPVorgangarchiv_Art.AsInteger = iTmpKz
                 ' The key date is built as d.m.yyyy without leading zeros, for example 5.3.2024.
-                BPVorgangarchiv_Dat.AsString = Day(HlpVgPosDatum) & "." & Month(HlpVgPosDatum) & "." & Year(HlpVgPosDatum)
+                BPVorgangarchiv_Dat.AsString = DateAndTime.Day(HlpVgPosDatum) & "." & Month(HlpVgPosDatum) & "." & Year(HlpVgPosDatum)
 
                 ' Both key fields, Art and date, must match. A day without a document of this kind
                 ' goes to the Else branch.
@@ -856,6 +856,7 @@ Partial Public Class frmStatus
                                     Meldung += EigenMasse.ToString & " KG"
                                 Else
                                     EigenMasse = 0
+                                    PositionsGewicht = mdlAllgemein.DoubleNOTDBNull(BPVorgangpositionArchiv.Fields.Item("Mge").Value, 0.0)
                                     Meldung = "Den Artikel gibt es nicht - es kann kein Gewicht geholt werden."
                                 End If
                                 mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
@@ -865,9 +866,10 @@ Partial Public Class frmStatus
                                 ' the position quantity is sent, rounded to whole units.
                                 Select Case besondereMasseinheit
                                     Case "Mge der jew. Pos. in Stk * Gewicht"
-                                        MasseinheitWert = EigenMasse * PositionsGewicht
+                                        ' EigenMasse is already the quantity times the weight, as in the import pass.
+                                        MasseinheitWert = EigenMasse
                                         MasseinheitWert = Math.Round(MasseinheitWert, 0)
-                                        Meldung = "Masseinheit: Mge der jew. Pos. in Stk * Gewicht --> " & EigenMasse.ToString & " * " & PositionsGewicht.ToString & " = " & MasseinheitWert.ToString
+                                        Meldung = "Masseinheit: Mge der jew. Pos. in Stk * Gewicht --> " & MasseinheitWert.ToString
                                         insertCommand.Parameters.AddWithValue("@masseinheit", MasseinheitWert)
                                     Case Else
                                         Meldung = "Masseinheit: " & besondereMasseinheit & " --> Menge: " & Math.Round(PositionsGewicht, 0)
@@ -1112,15 +1114,14 @@ Abbruch_VORGANG:
                     szUrsprungsregion = szV_Ursprungsregion.ToString
 
                     'Statistische Warennummer zu Import Artikeln
-                    warennr = mdlAllgemein.StringNOTDBNull(BPArtikel.Fields.Item(ArtSelStatWarNr).Text, "")
+                    warennr = Replace(mdlAllgemein.StringNOTDBNull(BPArtikel.Fields.Item(ArtSelStatWarNr).Text, ""), " ", "").Trim
                     If warennr = "" Then
                         YNFehlerWarennum = True
                         Meldung = mdlAllgemein.StringNOTDBNull(BPARTIKEL_ARTNR.Text, "") & " Keine stat. Warennummer bei diesem Artikel gefunden. Position wird nicht gemeldet."
                         mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
                     Else
-                        ' Unlike the export check, blanks are not removed first, so a blank counts
-                        ' as an invalid character. Numbers shorter than 8 digits are not flagged
-                        ' here.
+                        ' As in the export check, blanks were removed first. Numbers shorter than
+                        ' 8 digits are not flagged here.
                         costInternCheck = "1234567890"
                         For costInternind = 1 To Len(warennr)
                             If InStr(costInternCheck, Mid(warennr, costInternind, 1)) = 0 Then

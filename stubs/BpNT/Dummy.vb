@@ -1,2 +1,0 @@
-Public Class Dummy
-End Class
