@@ -55,10 +55,11 @@ Public Class frmEinstAllgemein
     End Sub
 
     ''' <summary>
-    ''' Names compare case-insensitively, so reopening the page already shown does nothing.
+    ''' Names compare case-insensitively, so reopening the page already shown does nothing; a page
+    ''' that closed itself (its own Exit) is opened anew.
     ''' </summary>
     Public Sub Open_Form_by_Name(ByVal Formularname As String)
-        If Not IsNothing(Einstform) Then
+        If Not IsNothing(Einstform) AndAlso Not Einstform.IsDisposed Then
             If Einstform.Name.ToUpper = Formularname.ToUpper Then Exit Sub
         End If
         Try

@@ -93,7 +93,7 @@ Public Class frmLaenderliste
 
         FBFormulardatenSavePure_Tabname(Me, "BPPARAMETER", 1, Nothing)
 
-        frmHauptform.HauptformMenueDarstellung(True)
+        ' The page lives inside the settings window; the main menu comes back when that closes.
 
 
         Threading.Thread.Sleep(500)

@@ -153,6 +153,10 @@ Partial Public Class frmOptionen
             BPMandant_VIBl.Next()
         Loop
 
+        ' The combos bound directly (Bundesland, Geschäftsarten, Infoblatt) can show their stored entry
+        ' only once their lists are filled, so the binding is applied once more.
+        Datenbindung_Herstellen_Pure(Me, "BPPARAMETER", 1, Nothing)
+
         ' The handlers are attached only after Comboseleintragen has set the initial selections.
         ' Attaching them earlier would make loading write back into the textboxes and move the
         ' focus.

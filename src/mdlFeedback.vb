@@ -79,7 +79,12 @@ Module mdlFeedback
             If Environment.OSVersion.Platform = PlatformID.Unix Then
                 ' Mono übergibt Ordner nicht an den Desktop (Process.Start(Ordner) meldet "Datei nicht gefunden"),
                 ' daher direkt xdg-open, das den Dateimanager des Desktops startet.
-                Dim Dateimanager As Process = Process.Start(New ProcessStartInfo("xdg-open", """" & Ordner & """") With {.UseShellExecute = False})
+                Dim Dateimanager As Process
+                Try
+                    Dateimanager = Process.Start(New ProcessStartInfo("xdg-open", """" & Ordner & """") With {.UseShellExecute = False})
+                Catch ex As System.ComponentModel.Win32Exception
+                    Throw New ApplicationException("xdg-open (startet den Dateimanager des Desktops) ist nicht vorhanden.")
+                End Try
                 If Dateimanager.WaitForExit(2000) AndAlso Dateimanager.ExitCode <> 0 Then
                     Throw New ApplicationException("xdg-open endete mit Fehler " & Dateimanager.ExitCode & ".")
                 End If

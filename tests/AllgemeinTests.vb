@@ -6,7 +6,7 @@ Imports System.Reflection
 Imports Microsoft.VisualBasic.ApplicationServices
 
 ''' <summary>
-''' Start, Protokoll, INI, Updateabfrage (mdlAllgemein, ApplicationEvents). Jeder Test bekommt einen
+''' Start, Protokoll, INI, Updateabfrage, Anmeldung (mdlAllgemein, ApplicationEvents, frmLogin). Jeder Test bekommt einen
 ''' eigenen Datenordner und ein eigenes Protokoll.
 ''' </summary>
 Public Class AllgemeinTests

@@ -4,14 +4,13 @@
 set -eo pipefail
 cd "$(dirname "$0")/.."
 dotnet build tests/Sahne.Tests.vbproj -nologo -v q
-bash stubs/prepare.sh tests/bin/Debug
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 export MONO_IOMAP=all LANG=de_DE.UTF-8 LC_ALL=de_DE.UTF-8
 set +e
 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/Debug/Sahne.Tests.dll -noshadow -parallel none -nologo "$@" 2>&1 | tee /tmp/sahne-tests.log
 rc=${PIPESTATUS[0]}
 set -e
-summary=$(grep -E "Total: [0-9]+" /tmp/sahne-tests.log | tail -1)
+summary=$(grep -aE "Total: [0-9]+" /tmp/sahne-tests.log | tail -1)
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$summary")
 failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$summary")
 errors=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$summary")

@@ -97,10 +97,10 @@ Namespace Lists
             Controls.Add(Header)
         End Sub
 
-        ''' <summary>Bound columns get the width of their shown values.</summary>
+        ''' <summary>Bound columns get the width of their header and values.</summary>
         Protected Overrides Sub OnDataBindingComplete(e As DataGridViewBindingCompleteEventArgs)
             MyBase.OnDataBindingComplete(e)
-            AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
+            AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
         End Sub
 
         Protected Overrides Sub OnSizeChanged(e As EventArgs)
