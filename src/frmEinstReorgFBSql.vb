@@ -253,8 +253,8 @@ Public Class FrmEinstReorgFBSql
         Try
             For Each SQLString In SQLStringArray
                 ' A nonzero length counts as true, so blank and whitespace-only lines are not
-                ' executed.
-                If SQLString.Trim.Length Then
+                ' executed. Replace gives Nothing for an empty line, which Len(Trim()) takes as "".
+                If Len(Trim(SQLString)) Then
                     ' der Eintrag ist gefüllt
                     Meldung = "Folgendes SQL Statement wird nun ausgeführt:" & vbNewLine
                     Meldung = Meldung & SQLString

@@ -198,6 +198,8 @@ Partial Public Class frmStatus
         ' A second click would call RunWorkerAsync on a busy worker, which throws
         ' InvalidOperationException.
         cmdStart.Enabled = False
+        ' Abbruch (disabled in the designer) can be clicked only while the worker runs.
+        cmdAbbruch.Enabled = True
 
         BGWAuswertung.RunWorkerAsync()
 
@@ -209,6 +211,7 @@ Partial Public Class frmStatus
         End While
 
         cmdStart.Enabled = True
+        cmdAbbruch.Enabled = False
 
         ' Abbruch_Geklickt is reset at the top of every click. When it is True here, no output
         ' files are written.

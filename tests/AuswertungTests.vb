@@ -18,6 +18,7 @@ Public Class AuswertungTests
     Private ReadOnly Mandant As String
     Private ReadOnly Ausgabe As String
     Private Maske As frmStatus
+    Private Abbrechen As Boolean
 
     Public Sub New()
         If FB_Tabellen IsNot Nothing Then FB_Tabellen.Close()
@@ -115,6 +116,8 @@ Public Class AuswertungTests
         Maske.chkAuswertungImport.Checked = Import
         Maske.txtAusgabeOrdner.Text = Ausgabe
         Maske.txtVorgangfilter.Text = Filter
+        ' Abbruch beim ersten Fortschritt, über den Knopf (nur klickbar, solange die Auswertung läuft).
+        If Abbrechen Then AddHandler Maske.BGWAuswertung.ProgressChanged, Sub(s, e) Maske.cmdAbbruch.PerformClick()
         Maske.GetType().GetMethod("cmdStart_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Maske, {Maske, EventArgs.Empty})
     End Sub
 
@@ -211,11 +214,17 @@ Public Class AuswertungTests
     End Sub
 
     <Fact>
-    Public Sub Ohne_Richtung_oder_ohne_Vorgangart_bricht_Start_ab()
+    Public Sub Ohne_Richtung_ohne_Vorgangart_oder_mit_Abbruch_keine_Dateien()
         Auswerten(False, False)
         Optionen("VORGANGCHECK2", 0, "VORGANGCHECK3", 0)
         Auswerten(True, False)
         Assert.Equal({"Weder Export noch Import soll geprüft werden.", "Keine Vorgangart für die Auswertung ausgewählt!"}, Meldungen)
+        Optionen("VORGANGCHECK2", 1)
+        Abbrechen = True
+        Auswerten(True, True)
+        Assert.Equal(2, Meldungen.Count)
+        Assert.False(Maske.cmdAbbruch.Enabled)
+        Assert.True(Maske.cmdStart.Enabled)
         Assert.Empty(Directory.GetFiles(Ausgabe))
     End Sub
 End Class

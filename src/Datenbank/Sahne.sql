@@ -55,7 +55,7 @@ CREATE TABLE LAENDER (
     ID           INTEGER NOT NULL PRIMARY KEY,
     BEZ          VARCHAR(100),
     ISOKENNZ     VARCHAR(3),
-    ISTMELDELAND INTEGER DEFAULT 0
+    ISTMELDELAND BOOLEAN DEFAULT FALSE
 );
 
 /* Statistische Warennummern mit Warenbezeichnung */
