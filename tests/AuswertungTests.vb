@@ -118,7 +118,7 @@ Public Class AuswertungTests
         Maske.txtVorgangfilter.Text = Filter
         ' Abbruch beim ersten Fortschritt, über den Knopf (nur klickbar, solange die Auswertung läuft).
         If Abbrechen Then AddHandler Maske.BGWAuswertung.ProgressChanged, Sub(s, e) Maske.cmdAbbruch.PerformClick()
-        Maske.GetType().GetMethod("cmdStart_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Maske, {Maske, EventArgs.Empty})
+        Maske.cmdStart.PerformClick()
     End Sub
 
     Private Function Datei(ByVal Name As String) As String()
