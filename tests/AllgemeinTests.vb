@@ -43,11 +43,7 @@ Public Class AllgemeinTests
     ''' Updateabfrage ins Internet), dann OK geklickt.
     ''' </summary>
     Private Function Anmelden() As frmLogin
-        Dim Ordner As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(Path.Combine(Ordner, "stubs", "BpNT", "Beispiel"))
-            Ordner = Path.GetDirectoryName(Ordner.TrimEnd("/"c))
-        Loop
-        Assert.Equal(0, Registrieren.Registrierung.Main({Path.Combine(Ordner, "stubs", "BpNT", "Beispiel")}))
+        Beispiel_registrieren()
         BPKundendaten = Nothing
         FB_Database_Connectionstring()
         Assert.True(FBConnectToDatabase(FBcsb.ToString()))
@@ -61,6 +57,14 @@ Public Class AllgemeinTests
         GetType(frmLogin).GetMethod("cmdOK_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Maske, {Maske, EventArgs.Empty})
         Return Maske
     End Function
+
+    Private Shared Sub Beispiel_registrieren()
+        Dim Ordner As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until Directory.Exists(Path.Combine(Ordner, "stubs", "BpNT", "Beispiel"))
+            Ordner = Path.GetDirectoryName(Ordner.TrimEnd("/"c))
+        Loop
+        Assert.Equal(0, Registrieren.Registrierung.Main({Path.Combine(Ordner, "stubs", "BpNT", "Beispiel")}))
+    End Sub
 
     <Fact>
     Public Sub Anmeldung_ohne_und_mit_unlesbarer_Lizenzdatei_im_Demomodus()
@@ -114,7 +118,7 @@ Public Class AllgemeinTests
     End Function
 
     <Fact>
-    Public Sub Start_legt_Ordner_an_und_oeffnet_das_Protokoll()
+    Public Sub Start_legt_Ordner_an_und_laedt_die_Anmeldung_auf_frischer_Datenbank()
         Protokoll.Close()
         Dim Anwendung As New Global.Sahne.My.MyApplication()
         Anwendung.MyApplication_Startup(Anwendung, New StartupEventArgs(New ReadOnlyCollection(Of String)({"/a", "b"})))
@@ -123,6 +127,19 @@ Public Class AllgemeinTests
             Assert.True(Directory.Exists(Path.Combine(CommonAppDataFolder, Unterordner)), Unterordner)
         Next
         Assert.True(Protokollfunktion)
+        ' Dann lädt frmLogin auf der noch nicht vorhandenen Datenbank; seine Updateabfrage geht an
+        ' einen geschlossenen Port dieses Rechners statt ins Internet.
+        Beispiel_registrieren()
+        Dim Frei As New TcpListener(IPAddress.Loopback, 0)
+        Frei.Start()
+        WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", CType(Frei.LocalEndpoint, IPEndPoint).Port)
+        Frei.Stop()
+        Dim Maske As New frmLogin
+        Maske.Show()
+        Assert.True(Maske.Visible And Maske.cmdOK.Enabled)
+        Assert.Equal(GetProgrammversion(False), Maske.lblVersion.Text)
+        Assert.Equal(CommonAppDataFolder & "\Auswertungen", FBGetDataSQLString("AUSGABEORDNER", "BPPARAMETER", 0, Nothing))
+        Maske.Close()
         Assert.Contains("Programmstart: Sahne " & GetProgrammversion(True), Protokolltext())
     End Sub
 

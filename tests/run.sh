@@ -10,10 +10,7 @@ set +e
 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/Debug/Sahne.Tests.dll -noshadow -parallel none -nologo "$@" 2>&1 | tee /tmp/sahne-tests.log
 rc=${PIPESTATUS[0]}
 set -e
-summary=$(grep -aE "Total: [0-9]+" /tmp/sahne-tests.log | tail -1)
-total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$summary")
-failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$summary")
-errors=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$summary")
-skipped=$(sed -E 's/.*Skipped: ([0-9]+).*/\1/' <<<"$summary")
+zahl() { grep -ao "$1: [0-9]*" /tmp/sahne-tests.log | tail -1 | grep -o "[0-9]*" || echo 0; }
+total=$(zahl Total); failed=$(zahl Failed); errors=$(zahl Errors); skipped=$(zahl Skipped)
 echo "$((total - failed - skipped)) passed, $((failed + errors)) failed"
 exit $rc
