@@ -2,7 +2,6 @@ Imports System.Collections.ObjectModel
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
-Imports System.Reflection
 Imports Microsoft.VisualBasic.ApplicationServices
 
 ''' <summary>
@@ -30,9 +29,8 @@ Public Class AllgemeinTests
     ''' <summary>Beantwortet Monos Meldungsfenster mit Antwort und merkt sich "Titel: Text".</summary>
     Private Sub Uhr_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Uhr.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            Dim Feld As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-            If Feld IsNot Nothing AndAlso f.DialogResult = DialogResult.None Then
-                Meldungen.Add(f.Text & ": " & CStr(Feld.GetValue(f)))
+            If Meldungstext(f) IsNot Nothing AndAlso f.DialogResult = DialogResult.None Then
+                Meldungen.Add(f.Text & ": " & Meldungstext(f))
                 f.DialogResult = Antwort
             End If
         Next
@@ -54,16 +52,12 @@ Public Class AllgemeinTests
         Maske.txtBPKennwort.Text = "geheim"
         Maske.txtBPMandant.Text = "MUSTER"
         Maske.txtBPFirmenname.Text = "Muster Handel GmbH"
-        GetType(frmLogin).GetMethod("cmdOK_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Maske, {Maske, EventArgs.Empty})
+        Klicken(Maske, "cmdOK_Click")
         Return Maske
     End Function
 
     Private Shared Sub Beispiel_registrieren()
-        Dim Ordner As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(Path.Combine(Ordner, "stubs", "BpNT", "Beispiel"))
-            Ordner = Path.GetDirectoryName(Ordner.TrimEnd("/"c))
-        Loop
-        Assert.Equal(0, Registrieren.Registrierung.Main({Path.Combine(Ordner, "stubs", "BpNT", "Beispiel")}))
+        Assert.Equal(0, Registrieren.Registrierung.Main({Beispielordner()}))
     End Sub
 
     <Fact>

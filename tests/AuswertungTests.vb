@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports System.Text
 Imports FirebirdSql.Data.FirebirdClient
 Imports Microsoft.Win32
@@ -34,11 +33,7 @@ Public Class AuswertungTests
                  "VORGANGCHECK2", 1, "VORGANGART2", 5, "GESCHAEFTSART2", "11 Endgültiger Kauf/Verkauf",
                  "VORGANGCHECK3", 1, "VORGANGART3", 7, "GESCHAEFTSART3", "12 Ansichts- oder Probesendungen")
         ' Der Mandant als Kopie des Beispiels in einer eigenen Firma; dieselbe Installation wie das Register-Skript.
-        Dim Beispiel As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(Path.Combine(Beispiel, "stubs", "BpNT", "Beispiel"))
-            Beispiel = Path.GetDirectoryName(Beispiel.TrimEnd("/"c))
-        Loop
-        Beispiel = Path.Combine(Beispiel, "stubs", "BpNT", "Beispiel")
+        Dim Beispiel As String = Beispielordner()
         Assert.Equal(0, Registrieren.Registrierung.Main({Beispiel}))
         Mandant = Path.Combine(CommonAppDataFolder, "Firma", "MUSTER")
         Directory.CreateDirectory(Mandant)
@@ -67,9 +62,8 @@ Public Class AuswertungTests
 
     Private Sub Uhr_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Uhr.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            Dim Feld As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-            If Feld IsNot Nothing Then
-                Meldungen.Add(CStr(Feld.GetValue(f)))
+            If Meldungstext(f) IsNot Nothing Then
+                Meldungen.Add(Meldungstext(f))
                 f.DialogResult = If(f.Text = "Fertig", DialogResult.No, DialogResult.OK)
             End If
         Next

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' Einstellungen (frmEinstAllgemein und seine Seiten frmOptionen, frmLaenderliste, FrmEinstReorgFBSql)
@@ -18,11 +17,7 @@ Public Class EinstellungenTests
         FB_Database_Connectionstring()
         Assert.True(FBConnectToDatabase(FBcsb.ToString()))
         FBDataBaseConnection_for_Reorg = Nothing
-        Dim Ordner As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(Path.Combine(Ordner, "stubs", "BpNT", "Beispiel"))
-            Ordner = Path.GetDirectoryName(Ordner.TrimEnd("/"c))
-        Loop
-        Assert.Equal(0, Registrieren.Registrierung.Main({Path.Combine(Ordner, "stubs", "BpNT", "Beispiel")}))
+        Assert.Equal(0, Registrieren.Registrierung.Main({Beispielordner()}))
         BPAPP_ComObject_loeschen(True)
         Assert.True(BPInitialisieren("Admin", "geheim", "MUSTER", "Muster Handel GmbH", "NEXT"))
         Assert.True(NexT_Tabellen_Initialisieren())
@@ -38,9 +33,8 @@ Public Class EinstellungenTests
     ''' <summary>Beantwortet Meldungen mit Ja/OK (Text gemerkt), die InputBox mit Eingabe, die Kennwortabfrage mit Kennwort.</summary>
     Private Sub Uhr_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Uhr.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            Dim Feld As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-            If Feld IsNot Nothing AndAlso f.DialogResult = DialogResult.None Then
-                Meldungen.Add(CStr(Feld.GetValue(f)))
+            If Meldungstext(f) IsNot Nothing AndAlso f.DialogResult = DialogResult.None Then
+                Meldungen.Add(Meldungstext(f))
                 f.DialogResult = DialogResult.Yes
             ElseIf TypeOf f Is frmPasswordInputBox AndAlso f.Visible Then
                 CType(f, frmPasswordInputBox).txtKennwort.Text = Kennwort
@@ -51,10 +45,6 @@ Public Class EinstellungenTests
                 AllControls(f).OfType(Of Button).Single(Function(b) b.Text = If(Eingabe = "", "Cancel", "OK")).PerformClick()
             End If
         Next
-    End Sub
-
-    Private Shared Sub Klicken(ByVal Formular As Form, ByVal Handler As String)
-        Formular.GetType().GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Formular, {Formular, EventArgs.Empty})
     End Sub
 
     <Fact>

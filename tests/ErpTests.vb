@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports Microsoft.Win32
 
 ''' <summary>
@@ -32,21 +31,12 @@ Public Class ErpTests
     ''' <summary>Beantwortet die Meldungsfenster des Programms (Mono's MessageBoxForm) mit Ja/OK und merkt sich ihre Texte.</summary>
     Private Sub Uhr_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Uhr.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            Dim Feld As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-            If Feld IsNot Nothing Then
-                Meldungen.Add(CStr(Feld.GetValue(f)))
+            If Meldungstext(f) IsNot Nothing Then
+                Meldungen.Add(Meldungstext(f))
                 f.DialogResult = DialogResult.Yes
             End If
         Next
     End Sub
-
-    Private Shared Function Beispielordner() As String
-        Dim Ordner As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(Path.Combine(Ordner, "stubs", "BpNT", "Beispiel"))
-            Ordner = Path.GetDirectoryName(Ordner.TrimEnd("/"c))
-        Loop
-        Return Path.Combine(Ordner, "stubs", "BpNT", "Beispiel")
-    End Function
 
     Private Shared Function Protokolltext() As String
         Protokoll.Close()
@@ -65,10 +55,6 @@ Public Class ErpTests
         Maske.txtBPMandant.Text = Mandant
         Return Maske
     End Function
-
-    Private Shared Sub Klicken(ByVal Maske As Form, ByVal Handler As String)
-        Maske.GetType().GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Maske, {Maske, EventArgs.Empty})
-    End Sub
 
     <Fact>
     Public Sub Firmenname_holen_und_Anmeldung_am_Beispielmandanten()
