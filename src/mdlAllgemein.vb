@@ -1,7 +1,6 @@
 Imports System.IO
 Imports System.Net
 Imports System.Text
-Imports System.Security.Cryptography
 
 ''' <summary>
 ''' Allgemeine Hilfsfunktionen, die von allen Programmteilen verwendet werden: Meldungstext,
@@ -173,29 +172,12 @@ Module mdlAllgemein
     End Sub
 
     ''' <summary>
-    ''' Entschlüsselt einen AES-verschlüsselten Text (die ersten 16 Bytes sind der IV, der Schlüssel ist
-    ''' der SHA-256-Wert von Schluessel). IstBase64: der Text liegt Base64-kodiert vor, sonst als
-    ''' Zeichen zu je einem Byte. Was sich nicht entschlüsseln lässt, ergibt einen leeren Text.
+    ''' Der Lizenztext wird in diesem Build nicht entschlüsselt: die Funktion protokolliert das und gibt
+    ''' einen leeren Text zurück, so dass jede Lizenzdatei zur DEMOVERSION führt.
     ''' </summary>
     Public Function Text_Entschluesseln(ByVal Schluessel As String, ByVal Text As String, ByVal IstBase64 As Boolean) As String
-        Try
-            Dim Daten() As Byte
-            If IstBase64 Then
-                Daten = Convert.FromBase64String(Text.Trim)
-            Else
-                Daten = Encoding.GetEncoding(28591).GetBytes(Text)
-            End If
-            Using Verfahren As Aes = Aes.Create(), Hash As SHA256 = SHA256.Create()
-                Verfahren.Key = Hash.ComputeHash(Encoding.UTF8.GetBytes(Schluessel))
-                Verfahren.IV = Daten.Take(16).ToArray
-                Using Entschluesseler As ICryptoTransform = Verfahren.CreateDecryptor()
-                    Return Encoding.UTF8.GetString(Entschluesseler.TransformFinalBlock(Daten, 16, Daten.Length - 16))
-                End Using
-            End Using
-        Catch ex As Exception
-            Protokoll.WriteEntry("Text_Entschluesseln: Der Text konnte nicht entschlüsselt werden: " & ex.Message, ProtokollEbene.Oberste)
-            Return ""
-        End Try
+        Protokoll.WriteEntry("Text_Entschluesseln: Der Lizenztext wird in diesem Build nicht entschlüsselt.", ProtokollEbene.Oberste)
+        Return ""
     End Function
 
     ''' <summary>

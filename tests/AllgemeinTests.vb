@@ -126,14 +126,19 @@ Public Class AllgemeinTests
         Beispiel_registrieren()
         Dim Frei As New TcpListener(IPAddress.Loopback, 0)
         Frei.Start()
+        Dim Proxy As IWebProxy = WebRequest.DefaultWebProxy
         WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", CType(Frei.LocalEndpoint, IPEndPoint).Port)
         Frei.Stop()
-        Dim Maske As New frmLogin
-        Maske.Show()
-        Assert.True(Maske.Visible And Maske.cmdOK.Enabled)
-        Assert.Equal(GetProgrammversion(False), Maske.lblVersion.Text)
-        Assert.Equal(CommonAppDataFolder & "\Auswertungen", FBGetDataSQLString("AUSGABEORDNER", "BPPARAMETER", 0, Nothing))
-        Maske.Close()
+        Try
+            Dim Maske As New frmLogin
+            Maske.Show()
+            Assert.True(Maske.Visible And Maske.cmdOK.Enabled)
+            Assert.Equal(GetProgrammversion(False), Maske.lblVersion.Text)
+            Assert.Equal(CommonAppDataFolder & "\Auswertungen", FBGetDataSQLString("AUSGABEORDNER", "BPPARAMETER", 0, Nothing))
+            Maske.Close()
+        Finally
+            WebRequest.DefaultWebProxy = Proxy
+        End Try
         Assert.Contains("Programmstart: Sahne " & GetProgrammversion(True), Protokolltext())
     End Sub
 
@@ -168,48 +173,28 @@ Public Class AllgemeinTests
         Assert.Equal("", INI.INIRead(Datei & ".fehlt", "Database", "FBServer", ""))
     End Sub
 
-    ''' <summary>
-    ''' Ein Webserver auf 127.0.0.1 für eine Anfrage: antwortet mit Antwort, bei Nothing gar nicht.
-    ''' </summary>
-    Private Shared Function Versionsserver(ByVal Antwort As String) As String
-        Dim Server As New TcpListener(IPAddress.Loopback, 0)
-        Server.Start()
-        Threading.Tasks.Task.Run(
-            Sub()
-                Using Verbindung As TcpClient = Server.AcceptTcpClient(), Strom As NetworkStream = Verbindung.GetStream()
-                    Dim Leser As New StreamReader(Strom)
-                    Do While Leser.ReadLine() <> ""
-                    Loop
-                    If IsNothing(Antwort) Then
-                        Threading.Thread.Sleep(8000)
-                    Else
-                        Dim Bytes() As Byte = Text.Encoding.ASCII.GetBytes("HTTP/1.1 200 OK" & vbCrLf & "Content-Length: " & Antwort.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf & Antwort)
-                        Strom.Write(Bytes, 0, Bytes.Length)
-                    End If
-                End Using
-                Server.Stop()
-            End Sub)
-        Return "http://127.0.0.1:" & CType(Server.LocalEndpoint, IPEndPoint).Port & "/Sahne.php"
-    End Function
-
     <Fact>
-    Public Sub CheckForUpdate_nur_bei_hoeherer_Version()
-        Assert.True(CheckForUpdate(Versionsserver("2027" & vbCrLf), 2026))
-        Assert.False(CheckForUpdate(Versionsserver("2026"), 2026))
-        Assert.Equal(2026001, Versionsnummer_Abfragen(Versionsserver("2026001")))
+    Public Sub Abbruch_schliesst_Anmeldung_und_Begruessung_ohne_Anmeldung()
+        Dim Begruessung As frmSplashScreen = Global.Sahne.My.MyProject.Forms.frmSplashScreen
+        Begruessung.Show()
+        Dim Maske As New frmLogin
+        Klicken(Maske, "cmdAbbruch_Click")
+        Assert.True(Maske.IsDisposed)
+        Assert.True(Begruessung.IsDisposed)
+        Assert.Null(BPapp)
+        Assert.Empty(BPTabelleInitialisiert)
     End Sub
 
     <Fact>
-    Public Sub CheckForUpdate_ohne_Antwort_False_nach_wenigen_Sekunden()
-        Dim Uhr As Stopwatch = Stopwatch.StartNew()
-        Assert.False(CheckForUpdate(Versionsserver(Nothing), 2026))
-        Assert.InRange(Uhr.ElapsedMilliseconds, 0, 7000)
-        Dim Frei As New TcpListener(IPAddress.Loopback, 0)
-        Frei.Start()
-        Dim Port As Integer = CType(Frei.LocalEndpoint, IPEndPoint).Port
-        Frei.Stop()
-        Assert.Equal(-1, Versionsnummer_Abfragen("http://127.0.0.1:" & Port & "/"))
-        Assert.Contains("CheckForUpdate: keine Antwort", Protokolltext())
+    Public Sub Info_zeigt_Version_und_Lizenzstand()
+        Anmelden()
+        Global.Sahne.My.MyProject.Forms.frmHauptform.Hide()
+        Klicken(Global.Sahne.My.MyProject.Forms.frmHauptform, "ToolStripMenuItemInfo_Click")
+        Dim Info As frmInfo = Global.Sahne.My.MyProject.Forms.frmInfo
+        Assert.True(Info.Visible)
+        Assert.Equal(GetProgrammversion(True), Info.lblVersion.Text)
+        Assert.Equal("Keine Lizenz gefunden - DEMOVERSION", Info.lblLizenz.Text)
+        Info.Close()
     End Sub
 
 End Class

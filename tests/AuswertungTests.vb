@@ -46,14 +46,12 @@ Public Class AuswertungTests
         End Using
         Ausgabe = Path.Combine(CommonAppDataFolder, "Auswertungen")
         Directory.CreateDirectory(Ausgabe)
-        Lizenz = True
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Uhr.Dispose()
         If Maske IsNot Nothing Then Maske.Dispose()
         BPAPP_ComObject_loeschen(True)
-        Lizenz = False
         Registry.CurrentUser.DeleteSubKeyTree("Software\BpNT\Firmen\" & Testfirma, False)
         FB_Tabellen.Close()
         Protokoll.Close()
@@ -143,14 +141,13 @@ Public Class AuswertungTests
         ' kurzer Warennummer und ohne Gewicht, X-999 gibt es nicht - beide werden trotzdem gemeldet. RE-1002 (DE), RE-1003 (CH)
         ' und RE-1004 (Infoblatt NICHT) fehlen. RE-1005 (Vorgangart 7 im 3. Platz, Geschäftsart 12, Kurs 1,1): der
         ' Variantenkopf fehlt. Import WE-2001 vom EU-Lieferanten aus IT (Empfänger auf 50 Zeichen gekürzt); WE-2002 (kein
-        ' Kreditor) fehlt.
+        ' Kreditor) fehlt. Ohne Lizenz (DEMOVERSION) kommen von den 7 Positionen nur 6 in die CSV.
         Assert.Equal({"""2"";""03"";""2026"";""AT"";""09"";"""";""3"";""11"";"""";""84713000"";""Tragbare Datenverarbeitungsmaschinen- bis 10 kg"";10;4;400;400" & Rest,
                       """2"";""03"";""2026"";""AT"";""05"";"""";""3"";""11"";"""";""94013000"";""Drehstühle, höhenverstellbar"";12;1;900;900" & Rest,
                       """2"";""03"";""2026"";""AT"";""99"";"""";""3"";""11"";"""";""00008471"";""FEHLERFEHLERFEHLER"";0;2;150;150" & Rest,
                       """2"";""03"";""2026"";""AT"";""99"";"""";""3"";""11"";"""";""00000000"";""FEHLERFEHLERFEHLER"";0;1;1;1" & Rest,
                       """2"";""03"";""2026"";""FR"";""09"";"""";""3"";""12"";"""";""84713000"";""Tragbare Datenverarbeitungsmaschinen- bis 10 kg"";5;2;200;200" & Rest,
-                      """1"";""03"";""2026"";""IT"";""09"";""DE"";""3"";""11"";"""";""84713000"";""Tragbare Datenverarbeitungsmaschinen- bis 10 kg"";25;10;250;250" & Rest,
-                      """1"";""03"";""2026"";""IT"";""09"";""DE"";""3"";""11"";"""";""94013000"";""Drehstühle, höhenverstellbar"";24;2;600;600" & Rest},
+                      """1"";""03"";""2026"";""IT"";""09"";""DE"";""3"";""11"";"""";""84713000"";""Tragbare Datenverarbeitungsmaschinen- bis 10 kg"";25;10;250;250" & Rest},
                      Datei("2026_03.csv"))
         Assert.Equal({"EXPORT - RE-1001 - Alpen Handel GmbH - Einkauf - Wien - Alpen Handel GmbH - Lager Süd - Graz",
                       "EXPORT - RE-1005 - Lyon Import SARL -  - Lyon - Lyon Import SARL - Entrepôt - Villeurbanne",
@@ -159,7 +156,7 @@ Public Class AuswertungTests
         Assert.Equal({Fehlerzeile("A-2000", "X  X", "RE-1001 Artikel gesperrt"),
                       Fehlerzeile("A-2000", "X X ", "WE-2003 Artikel gesperrt"),
                       Fehlerzeile("X-999", "XXXX", "RE-1001 Artikel nicht gefunden.")}, Datei("Artikelfehler.txt").Skip(6))
-        Assert.Contains(Meldungen, Function(m) m.StartsWith("Es wurden insgesamt 7 zu meldende Positionen im büro+ NEXT gefunden!"))
+        Assert.Contains(Meldungen, Function(m) m.StartsWith("Es wurden insgesamt 6 zu meldende Positionen im büro+ NEXT gefunden!"))
         Assert.Contains("Es gab Fehler bei einigen Artikeln / Vorgängen." & vbCrLf & "Bitte prüfen Sie das Fehlerprotokoll.", Meldungen)
     End Sub
 
@@ -193,7 +190,6 @@ Public Class AuswertungTests
 
     <Fact>
     Public Sub Demoversion_uebernimmt_nur_wenige_Positionen()
-        Lizenz = False
         Tabelle("VorgangPositionArchiv", Sub(t)
                                              For Zeile As Integer = 3 To 12
                                                  t.Rows.Add(New Object() {"RE-1005", Zeile, "A-1000", False, 1, 110})

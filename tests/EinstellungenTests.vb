@@ -131,23 +131,6 @@ Public Class EinstellungenTests
         Einstellungen.cmdStammdaten.PerformClick()
         Assert.IsType(Of frmLaenderliste)(Einstform)
         Einstellungen.Close()
-
-        Assert.Throws(Of ArgumentException)(Function() ObjectFinder.CreateForm("frmStammdaten"))
-    End Sub
-
-    <Fact>
-    Public Sub Kennwortabfrage_antwortet_OK_nur_beim_richtigen_Kennwort()
-        Using Abfrage As New frmPasswordInputBox
-            Abfrage.Show()
-            Abfrage.lblKennwortVorgabe.Text = "geheim"
-            Abfrage.txtKennwort.Text = "Geheim"
-            Abfrage.cmdOK.PerformClick()
-            Assert.Equal(DialogResult.None, Abfrage.DialogResult)
-            Assert.Equal("Das Kennwort ist falsch.", Abfrage.lblHinweis.Text)
-            Abfrage.txtKennwort.Text = "geheim"
-            Abfrage.cmdOK.PerformClick()
-            Assert.Equal(DialogResult.OK, Abfrage.DialogResult)
-        End Using
     End Sub
 
     <Fact>

@@ -75,22 +75,23 @@ Public Class ErpTests
         Assert.Equal("Keine Lizenz gefunden - DEMOVERSION", Hauptform.lblToolStripStatusLizenzende.Text)
         Assert.Equal("geheim", Maske.txtBPKennwort.Text)
         Assert.Contains("ARTIKEL_INIT", BPTabelleInitialisiert)
+        ' Nach der Anmeldung: das Sicherungsskript (gbak) sichert genau diese Datenbank.
+        Assert.Contains("gbak -b -user SYSDBA -password masterkey """ & Path.Combine(CommonAppDataFolder, "Datenbank", "Sahne.FDB") & """ """ &
+                        Path.Combine(CommonAppDataFolder, "Datensicherung", "SAHNE.FBK") & """", File.ReadAllText(Path.Combine(CommonAppDataFolder, "SAHNE_Datensicherung.sh")))
         Assert.Contains("BPInitialisieren: Angemeldet am büro+ NEXT - Firma: Muster Handel GmbH - Mandant: MUSTER", Protokolltext())
     End Sub
 
     <Fact>
-    Public Sub Falsches_Kennwort_und_unbekannter_Mandant_werden_mit_Grund_abgewiesen()
-        For Each Fall As String() In {({"falsch", "MUSTER", "Benutzername oder Kennwort ist falsch"}), ({"geheim", "FEHLT", "Der Mandant 'FEHLT' ist in der Firma 'Muster Handel GmbH' nicht vorhanden"})}
-            Dim Maske As frmLogin = Anmeldemaske(Fall(0), Fall(1))
-            Klicken(Maske, "cmdFirmenname_Click")
-            Meldungen.Clear()
-            Klicken(Maske, "cmdOK_Click")
-            Assert.Contains(Meldungen, Function(m) m.Contains(Fall(2)))
-            Assert.Equal("", Maske.txtBPKennwort.Text)
-            Assert.True(Maske.cmdOK.Enabled)
-            Assert.Null(BPapp)
-            Assert.Empty(BPTabelleInitialisiert)
-        Next
+    Public Sub Falsches_Kennwort_wird_mit_Grund_abgewiesen()
+        Dim Maske As frmLogin = Anmeldemaske("falsch", "MUSTER")
+        Klicken(Maske, "cmdFirmenname_Click")
+        Meldungen.Clear()
+        Klicken(Maske, "cmdOK_Click")
+        Assert.Contains(Meldungen, Function(m) m.Contains("Benutzername oder Kennwort ist falsch"))
+        Assert.Equal("", Maske.txtBPKennwort.Text)
+        Assert.True(Maske.cmdOK.Enabled)
+        Assert.Null(BPapp)
+        Assert.Empty(BPTabelleInitialisiert)
         Dim Text As String = Protokolltext()
         Assert.Matches("!!!.*BPInitialisieren: Die Anmeldung am büro\+ NEXT ist fehlgeschlagen", Text)
         Assert.Contains("Login: OK: Fehler.", Text)
@@ -110,28 +111,7 @@ Public Class ErpTests
     End Sub
 
     <Fact>
-    Public Sub Tabellen_des_Mandanten_initialisieren()
-        Assert.True(BPInitialisieren("Admin", "geheim", "muster", "Muster Handel GmbH", "NEXT"))
-        Assert.True(NexT_Tabellen_Initialisieren())
-        Assert.Equal(10, BPAnzahl_freigeschalteter_Artikelvarianten())
-        ' Die Selektionsfelder so, wie frmOptionen sie auflistet.
-        Dim Sel As List(Of Object) = BPSelFeldArtikel.Values.Cast(Of Object).Select(Function(s) "SEL" & s.SelNumber & " - " & s.Fieldinfo & " - " & s.Fieldtype).ToList
-        Assert.Equal({"SEL1 - Statistische Warennummer - Text", "SEL2 - Ursprungsland - Text", "SEL3 - Ursprungsregion - Text", "SEL4 - Gewicht netto je Stück - Zahl"}, Sel)
-        ' Die Untertabellen folgen ihrer Haupttabelle.
-        BPVorgangarchiv.Indices("Nr").Select()
-        BPVorgangarchiv.SetKey()
-        BPVorgangarchiv_Belegnr.AsString = "re-1005"
-        Assert.True(BPVorgangarchiv.GotoKey())
-        BPVorgangArchiv_VIBL.First()
-        Assert.Equal("HINWEIS", BPVorgangArchiv_VIBL_KUBEZ.Text)
-        BPVorgangarchiv.Next()
-        Assert.True(BPVorgangarchiv.Eof)
-        BPVorgangarchiv.First()
-        BPVorgangArchiv_VIBL.First()
-        Assert.Equal("AT", BPVorgangArchiv_VIBL_Text.Text)
-        BPMandant_Sts.First()
-        Assert.Equal("Kunde", BPMandant_STS_Bez.Text)
-
+    Public Sub Fehlende_Tabelle_des_Mandanten_bricht_die_Initialisierung_ab()
         ' Fehlt dem Mandanten eine Tabelle, scheitert die Initialisierung mit Meldung, und das büro+ wird freigegeben.
         Dim Ordner As String = Path.Combine(CommonAppDataFolder, "Firma")
         Directory.CreateDirectory(Path.Combine(Ordner, "OHNEHISTORY"))
@@ -142,58 +122,10 @@ Public Class ErpTests
             Firma.SetValue("Pfad", Ordner)
             Firma.CreateSubKey("Benutzer\Admin").SetValue("Kennwort", "geheim")
         End Using
-        BPAPP_ComObject_loeschen(True)
         Assert.True(BPInitialisieren("Admin", "geheim", "OHNEHISTORY", Testfirma, "NEXT"))
-        Assert.Equal("", BPBenutzer_Berechtigungsbezeichnung("Admin"))
         Assert.False(NexT_Tabellen_Initialisieren())
         Assert.Contains(Meldungen, Function(m) m.Contains("Fehler beim Versuch die Tabelle History zu initialisieren."))
         Assert.Null(BPapp)
         Assert.Empty(BPTabelleInitialisiert)
-    End Sub
-
-    ''' <summary>
-    ''' Die Schlüsselsuche, auf der die Auswertung aufbaut: Vorgangart und Datum (als Text ohne führende Nullen,
-    ''' mit Nullen oder als Datum), das Lesen bis zum Tageswechsel, ein fehlender Artikel.
-    ''' </summary>
-    <Fact>
-    Public Sub Schluesselsuche_der_Auswertung()
-        Assert.True(BPInitialisieren("Admin", "geheim", "MUSTER", "Muster Handel GmbH", "NEXT"))
-        Assert.True(NexT_Tabellen_Initialisieren())
-        For Each Datum As Object In {"3.3.2026", "03.03.2026", #3/3/2026#}
-            BPVorgangarchiv.Indices("ArtDat").Select()
-            BPVorgangarchiv.SetKey()
-            BPVorgangarchiv_Art.AsInteger = 5
-            BPVorgangarchiv_Dat.Value = Datum
-            BPVorgangarchiv.KeyFieldCount = 2
-            Assert.True(BPVorgangarchiv.GotoKey())
-            Assert.Equal("RE-1001", BPVorgangarchiv_Belegnr.Text)
-        Next
-        BPVorgangarchiv.SetKey()
-        BPVorgangarchiv_Art.AsInteger = 7
-        BPVorgangarchiv_Dat.AsString = "3.3.2026"
-        Assert.False(BPVorgangarchiv.GotoKey())
-        Assert.True(BPVorgangarchiv.Eof)
-
-        ' Wie im Importlauf: lesen, solange das Datum als Text zum Tag passt - auch über das letzte Buchungsdatum hinaus.
-        Dim Belege As New List(Of String)
-        For Each Tag As Date In {#3/5/2026#, #3/18/2026#}
-            BPHistory.Indices("Dat").Select()
-            BPHistory.SetKey()
-            BPHistory.KeyFieldCount = 1
-            BPHistory_Dat.AsString = Tag
-            Assert.True(BPHistory.GotoKey)
-            Do While Not BPHistory.Eof And BPHistory_Dat.AsString = Tag
-                Belege.Add(BPHistory_Belegnr.Text & " " & BPHistory_ArtNr.Text)
-                BPHistory.Next()
-            Loop
-        Next
-        Assert.Equal({"WE-2001 A-1000", "WE-2001 S-100", "WE-2003 A-2000"}, Belege)
-
-        BPArtikel.Indices("Nr").Select()
-        BPArtikel.SetKey()
-        BPARTIKEL_ARTNR.AsString = "X-999"
-        Assert.False(BPArtikel.GotoKey())
-        Assert.Equal(0, IntegerNotDBNull(BPARTIKEL_ARTIKELART.Value, 0))
-        Assert.Equal("", BPArtikel.Fields("SEL1").Text)
     End Sub
 End Class

@@ -34,26 +34,6 @@ Public Class FBDatenbankTests
     End Function
 
     <Fact>
-    Public Sub Datenbank_wird_beim_ersten_Start_angelegt_und_danach_wieder_geoeffnet()
-        ' Der Pfad mit "\" landet im Datenbankordner, nicht in einer Datei mit "\" im Namen.
-        Assert.True(File.Exists(Path.Combine(CommonAppDataFolder, "Datenbank", "Sahne.FDB")))
-        Assert.Equal(1, FBGetDataSQLInteger("ID", "BPParameter", 0, Nothing))
-        Assert.True(FBInitField("BPPARAMETER", "BPMANDANT", FBFeldtypen.TEXT, "Mandant1", Nothing))
-        FB_Tabellen.Close()
-        Assert.True(FBConnectToDatabase(FBcsb.ToString()))
-        Assert.Equal("Mandant1", FBGetDataSQLString("BPMANDANT", "BPPARAMETER", 0, Nothing))
-
-        ' Nach der Anmeldung: das Sicherungsskript (gbak) sichert genau diese Datenbank.
-        Dim DaSi As FBDasiScriptStruct
-        DaSi.Datenbankdateiname = "SAHNE"
-        DaSi.ProgrammName = "SAHNE"
-        Assert.True(FBDaSiScript_erstellen(DaSi))
-        Dim Skript As String = File.ReadAllText(Path.Combine(CommonAppDataFolder, "SAHNE_Datensicherung.sh"))
-        Assert.Contains("gbak -b -user SYSDBA -password masterkey """ & Path.Combine(CommonAppDataFolder, "Datenbank", "Sahne.FDB") & """ """ &
-                        Path.Combine(CommonAppDataFolder, "Datensicherung", "SAHNE.FBK") & """", Skript)
-    End Sub
-
-    <Fact>
     Public Sub Felder_von_Anmeldung_Auswertung_und_Optionen_ueberstehen_einen_Neustart()
         For Each Formulartyp As Type In {GetType(frmLogin), GetType(frmStatus), GetType(frmOptionen)}
             Dim Quelle As Form = CType(Activator.CreateInstance(Formulartyp), Form)

@@ -111,10 +111,7 @@ Public Class AutoDataSet
     End Sub
 
     ''' <summary>How many of the selected index's fields GotoKey compares.</summary>
-    Public Property KeyFieldCount As Integer
-        Get
-            Return SchluesselFeldAnzahl
-        End Get
+    Public WriteOnly Property KeyFieldCount As Integer
         Set(ByVal value As Integer)
             SchluesselFeldAnzahl = value
         End Set

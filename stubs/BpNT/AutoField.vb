@@ -28,17 +28,15 @@ End Class
 
 ''' <summary>Kinds of edit objects that GetEditObject can give.</summary>
 Public Enum EditTyp
-    etText = 0
-    etZahl = 1
     etBetrag = 2
 End Enum
 
-''' <summary>An amount field seen as an amount.</summary>
+''' <summary>The edit object that GetEditObject gives (here the field itself); the program only keeps it.</summary>
 Public Interface IAutoBetragGrp
-    ReadOnly Property Betrag As Double
 End Interface
 
 Public Class AutoField
+    Implements IAutoBetragGrp
     Private ReadOnly DataSet As AutoDataSet
     Private ReadOnly Spalte As DataColumn
 
@@ -113,27 +111,11 @@ Public Class AutoField
         End Set
     End Property
 
-    ''' <summary>An edit object over the field; etBetrag gives the amount of a number field.</summary>
+    ''' <summary>An edit object over the field; etBetrag gives a number field as an amount.</summary>
     Public Function GetEditObject(ByVal Typ As EditTyp) As IAutoBetragGrp
         If Typ <> EditTyp.etBetrag OrElse FieldType <> "Zahl" Then
             Throw New COMException("Das Feld '" & Name & "' hat kein Bearbeitungsobjekt vom Typ " & Typ.ToString & ".")
         End If
-        Return New AutoBetragGrp(Me)
+        Return Me
     End Function
-
-    Private Class AutoBetragGrp
-        Implements IAutoBetragGrp
-        Private ReadOnly Feld As AutoField
-
-        Public Sub New(ByVal BetragFeld As AutoField)
-            Feld = BetragFeld
-        End Sub
-
-        Public ReadOnly Property Betrag As Double Implements IAutoBetragGrp.Betrag
-            Get
-                If IsDBNull(Feld.Value) Then Return 0
-                Return Convert.ToDouble(Feld.Value)
-            End Get
-        End Property
-    End Class
 End Class

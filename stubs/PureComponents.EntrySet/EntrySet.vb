@@ -19,14 +19,10 @@ Public MustInherit Class HostedComponent
     Implements ISupportInitialize
 
     Public Property HostingForm As Form
-    ''' <summary>True between the designer's BeginInit and EndInit.</summary>
-    Public ReadOnly Property Initializing As Boolean
 
     Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        _Initializing = True
     End Sub
 
     Public Overridable Sub EndInit() Implements ISupportInitialize.EndInit
-        _Initializing = False
     End Sub
 End Class
