@@ -279,9 +279,12 @@ Public Class FrmFeedback
             ' Refresh so the "sending" label shows before the send call blocks the UI thread.
             Me.Refresh()
 
+            ' A port that is not a whole number stays 0, which SendSMTPeMail reports as its error.
+            Dim SMTPPort As Integer = 0
+            Integer.TryParse(Me.txtsmtpport.Text, SMTPPort)
             'Empfänger,Absender, Betreff, Body, smtpserver, "SMTP", , smtpuser, smtppassword
             mailerror = SendSMTPeMail(Me.txtSmtpEmpfaenger.Text, Me.txtsmtpAbsender.Text, mailsubject, Me.txtFehlerbeschreibung.Text, _
-                                     Me.txtsmtpserver.Text, 1, Nothing, Me.txtsmtpauthuser.Text, Me.txtsmtpauthpassword.Text, CInt(Me.txtsmtpport.Text), message, Me.chkSMTPEnableSSL.Checked)
+                                     Me.txtsmtpserver.Text, 1, Nothing, Me.txtsmtpauthuser.Text, Me.txtsmtpauthpassword.Text, SMTPPort, message, Me.chkSMTPEnableSSL.Checked)
             Cursor.Current = Cursors.Default
             Me.lblWirdGesendet.Visible = False
             Me.Refresh()

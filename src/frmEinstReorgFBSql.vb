@@ -184,7 +184,9 @@ Public Class FrmEinstReorgFBSql
 
             mySQLQueryBefehl = txtSQLQuery.Text
 
-            FBFillDataset(myTabelle, 999, "", mySQLQueryBefehl, "", mdlSahne.FBDataBaseConnection_for_Reorg, Nothing)
+            If Not FBFillDataset(myTabelle, 999, "", mySQLQueryBefehl, "", mdlSahne.FBDataBaseConnection_for_Reorg, Nothing) Then
+                MessageBox.Show("Die Abfrage konnte nicht ausgeführt werden - Prüfen Sie das Protokoll.")
+            End If
 
             ' Die Schleife ist wegen der Überschriftenanzeige im Grid
             For Each mydatacolumn In FBDataset.Tables(myTabelle).Columns
@@ -209,7 +211,7 @@ Public Class FrmEinstReorgFBSql
             DGVFBSQL.HeaderText = myTabelle.Trim & ": " & FBDataset.Tables(myTabelle).Rows.Count.ToString & " / " & myFBRecordCount.ToString & " Datensätze"
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -293,10 +295,17 @@ Public Class FrmEinstReorgFBSql
     End Sub
 
     Private Sub CmdLimiter_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmdLimiter.MouseDown
+        If LBox_FBsqltabellen.SelectedItem Is Nothing Then
+            MessageBox.Show("Keine Tabelle ausgewählt.")
+            Exit Sub
+        End If
         ' Val reads leading digits, and text that is not a number counts as 0. Example: limit 10
-        ' and start 20 give "Select first 10 SKIP 20 * from "TAB1";", which returns rows 21 to 30.
+        ' and start 20 give "Select first 10 SKIP 20 * from "TAB1";", which returns rows 21 to 30;
+        ' limit 0 and start 20 give "Select SKIP 20 * from "TAB1";".
         If Val(txtSQL_FBExportLimiter.Text) = 0 And Val(txtSQL_FBSkipLimiter.Text) = 0 Then
             txtSQLQuery.Text = "Select * from """ & LBox_FBsqltabellen.SelectedItem.ToString.Trim & """;"
+        ElseIf Val(txtSQL_FBExportLimiter.Text) = 0 Then
+            txtSQLQuery.Text = "Select SKIP " & txtSQL_FBSkipLimiter.Text & " * from """ & LBox_FBsqltabellen.SelectedItem.ToString.Trim & """;"
         ElseIf Val(txtSQL_FBSkipLimiter.Text) = 0 Then
             txtSQLQuery.Text = "Select first " & txtSQL_FBExportLimiter.Text & " * from """ & LBox_FBsqltabellen.SelectedItem.ToString.Trim & """;"
         Else
@@ -310,6 +319,10 @@ Public Class FrmEinstReorgFBSql
     End Sub
 
     Private Sub CmdNoLimit_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmdNoLimit.MouseDown
+        If LBox_FBsqltabellen.SelectedItem Is Nothing Then
+            MessageBox.Show("Keine Tabelle ausgewählt.")
+            Exit Sub
+        End If
         ' Both fields are set to 0, so the limit button afterwards also builds the query without
         ' FIRST or SKIP.
         txtSQL_FBExportLimiter.Text = "0"

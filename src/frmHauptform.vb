@@ -90,9 +90,10 @@ Public Class frmHauptform
         ' absorbs the null reference that results.
         Try
             anzeigeformular.Left = 0
-            ' Starts below the menu bar so the embedded form does not cover the menu.
+            ' Starts below the menu bar and ends above the status bar, so the embedded form covers
+            ' neither.
             anzeigeformular.Top = MenuLeiste.Height
-            anzeigeformular.Height = Me.Height + MenuLeiste.Height
+            anzeigeformular.Height = Me.ClientSize.Height - MenuLeiste.Height - StatusStrip.Height
             anzeigeformular.Width = Me.Width
             anzeigeformular.Refresh()
         Catch ex As Exception
@@ -123,6 +124,7 @@ Public Class frmHauptform
 
 
         Ergebnis = Update.ShowDialog()
+        Update.Dispose()
 
     End Sub
 
@@ -130,6 +132,7 @@ Public Class frmHauptform
         Dim ChangeLog As New FrmChangelog("https://www.vendor.example/Dateien/V5/Sahne/SahneChange.txt")
 
         ChangeLog.ShowDialog()
+        ChangeLog.Dispose()
 
     End Sub
 

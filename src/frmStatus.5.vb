@@ -514,6 +514,7 @@ Partial Public Class frmStatus
                                 mdlAllgemein.Protokoll.WriteErrorEntry("BGWAuswertung: " & mdlFBDatenbank.FBEQWP.Message)
                                 ' If the header insert fails, the document's positions are skipped
                                 ' and the next document is read.
+                                insertCommand.Dispose()
                                 GoTo Abbruch_VORGANG
                             End If
                             insertCommand.Dispose()
@@ -883,6 +884,7 @@ Partial Public Class frmStatus
                                     mdlFBDatenbank.FBEQWP = mdlFBDatenbank.FBExecuteQueryWithParameter(insertCommand)
                                     If Not mdlFBDatenbank.FBEQWP.Result Then
                                         mdlAllgemein.Protokoll.WriteErrorEntry("BGWAuswertung: " & mdlFBDatenbank.FBEQWP.Message)
+                                        insertCommand.Dispose()
                                         GoTo Abbruch_VORGANG
                                     End If
                                     insertCommand.Dispose()
@@ -891,10 +893,12 @@ Partial Public Class frmStatus
                                         mdlFBDatenbank.FBEQWP = mdlFBDatenbank.FBExecuteQueryWithParameter(insertCommand)
                                         If Not mdlFBDatenbank.FBEQWP.Result Then
                                             mdlAllgemein.Protokoll.WriteErrorEntry("BGWAuswertung: " & mdlFBDatenbank.FBEQWP.Message)
+                                            insertCommand.Dispose()
                                             GoTo Abbruch_VORGANG
                                         End If
                                         insertCommand.Dispose()
                                     Else
+                                        insertCommand.Dispose()
                                         Meldung = "*****   DEMO VERSION - Datensatz wurde nicht übernommen!"
                                         mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
                                     End If
@@ -941,6 +945,7 @@ Partial Public Class frmStatus
                                             mdlAllgemein.Protokoll.WriteErrorEntry("BGWAuswertung: " & mdlFBDatenbank.FBEQWP.Message)
                                             ' If the error row insert fails, the document's
                                             ' remaining positions are skipped.
+                                            insertCommand.Dispose()
                                             GoTo Abbruch_VORGANG
                                         End If
                                         insertCommand.Dispose()
@@ -1252,6 +1257,7 @@ Abbruch_VORGANG:
                         mdlFBDatenbank.FBEQWP = mdlFBDatenbank.FBExecuteQueryWithParameter(insertCommand)
                         If Not mdlFBDatenbank.FBEQWP.Result Then
                             mdlAllgemein.Protokoll.WriteErrorEntry("BGWAuswertung: " & mdlFBDatenbank.FBEQWP.Message)
+                            insertCommand.Dispose()
                             GoTo Abbruch_POSITION_INNER
                         End If
                         insertCommand.Dispose()
@@ -1261,8 +1267,11 @@ Abbruch_VORGANG:
 
                             If Not mdlFBDatenbank.FBEQWP.Result Then
                                 mdlAllgemein.Protokoll.WriteErrorEntry("BGWAuswertung: " & mdlFBDatenbank.FBEQWP.Message)
+                                insertCommand.Dispose()
                                 GoTo Abbruch_POSITION_INNER
                             End If
+                            insertCommand.Dispose()
+                        Else
                             insertCommand.Dispose()
                         End If
                         iPosNumImport += 1
@@ -1281,6 +1290,7 @@ Abbruch_VORGANG:
                     mdlFBDatenbank.FBEQWP = mdlFBDatenbank.FBExecuteQueryWithParameter(insertCommand)
                     If Not mdlFBDatenbank.FBEQWP.Result Then
                         mdlAllgemein.Protokoll.WriteErrorEntry("BGWAuswertung: " & mdlFBDatenbank.FBEQWP.Message)
+                        insertCommand.Dispose()
                         GoTo Abbruch_POSITION_INNER
                     End If
                     insertCommand.Dispose()
@@ -1340,7 +1350,7 @@ Abbruch_VORGANGARCHIV_INNER:
                 WorkerHelper.Counter = auswtag
                 WorkerHelper.Rekordanzahl = Anzahl_Tage
 
-                worker.ReportProgress(CInt(iAnzahlVorgaenge * 100 / Anzahl_Tage), WorkerHelper)
+                worker.ReportProgress(CInt(auswtag * 100 / Anzahl_Tage), WorkerHelper)
 
                 If worker.CancellationPending Then
                     e.Cancel = True

@@ -207,7 +207,7 @@ Partial Public Class frmStatus
             ExportString = ExportString & ";"
 
             '80Stellige Warenbezeichnung:
-            sqlString = "Select Text1 from Stammdaten where Stammdaten.Warennr='" & Replace(CType(MyRow.Item("Warennummer"), String), "'", "''") & "';"
+            sqlString = "Select Text1 from Stammdaten where Stammdaten.Warennr='" & Replace(StringNOTDBNull(MyRow.Item("Warennummer"), ""), "'", "''") & "';"
             sTemp = FBGetOneStringValue(sqlString, "FEHLERFEHLERFEHLER", Nothing)
 
             'Warenbezeichnung enthält kein Semikolo

@@ -126,9 +126,9 @@ Module mdlSahne
         End If
 
         ' The credentials and dialect are set after the branch, so they apply to both server
-        ' types.
+        ' types. The password is the setting FBPasswort in Sahne.exe.config.
         FBcsb.UserID = "SYSDBA"
-        FBcsb.Password = "masterkey"
+        FBcsb.Password = Configuration.ConfigurationManager.AppSettings("FBPasswort")
         FBcsb.Dialect = 3
     End Sub
 

@@ -158,6 +158,12 @@ Public Class AuswertungTests
                       Fehlerzeile("X-999", "XXXX", "RE-1001 Artikel nicht gefunden.")}, Datei("Artikelfehler.txt").Skip(6))
         Assert.Contains(Meldungen, Function(m) m.StartsWith("Es wurden insgesamt 6 zu meldende Positionen im büro+ NEXT gefunden!"))
         Assert.Contains("Es gab Fehler bei einigen Artikeln / Vorgängen." & vbCrLf & "Bitte prüfen Sie das Fehlerprotokoll.", Meldungen)
+        ' Eine Meldung ohne Warennummer (NULL) wird wie eine leere exportiert.
+        Dim Csv As String() = Datei("2026_03.csv")
+        SQL("UPDATE MELDUNG SET WARENNUMMER = NULL WHERE WARENNUMMER = ''")
+        Assert.Equal(1, FBGetRecordcount("MELDUNG", "WARENNUMMER IS NULL"))
+        Maske.Deutschland_Export()
+        Assert.Equal(Csv, Datei("2026_03.csv"))
     End Sub
 
     <Fact>

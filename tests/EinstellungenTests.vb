@@ -131,6 +131,12 @@ Public Class EinstellungenTests
         Einstellungen.cmdStammdaten.PerformClick()
         Assert.IsType(Of frmLaenderliste)(Einstform)
         Einstellungen.Close()
+        ' Über das Menü geöffnet liegen die Einstellungen zwischen Menü und Statusleiste.
+        Dim Hauptform As New frmHauptform
+        Hauptform.Show()
+        Klicken(Hauptform, "ToolStripMenuItemKonfigurationEinstellungen_Click")
+        Hauptform.Hide()
+        Assert.Equal(Hauptform.StatusStrip.Top, Hauptform.anzeigeformular.Bottom)
     End Sub
 
     <Fact>
@@ -138,6 +144,11 @@ Public Class EinstellungenTests
         Dim Ansicht As New FrmEinstReorgFBSql
         Ansicht.Show()
         Assert.Contains("LAENDER", Ansicht.LBox_FBsqltabellen.Items.Cast(Of String))
+        ' "alle" und das Limit ohne gewählte Tabelle melden das.
+        For Each Knopf As String In {"CmdNoLimit_MouseDown", "CmdLimiter_MouseDown"}
+            Ansicht.GetType().GetMethod(Knopf, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ansicht, {Ansicht, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Next
+        Assert.Equal({"Keine Tabelle ausgewählt.", "Keine Tabelle ausgewählt."}, Meldungen)
 
         ' Zwei Anweisungen, getrennt wie unter Mono getippt (nur LF) und mit leerer Zeile.
         Ansicht.txtSQLStatement.Text = "INSERT INTO LAENDER (BEZ) VALUES (""Polen"")" & vbLf & vbLf &
