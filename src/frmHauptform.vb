@@ -90,10 +90,10 @@ Public Class frmHauptform
         ' absorbs the null reference that results.
         Try
             anzeigeformular.Left = 0
-            ' Starts below the menu bar and ends above the status bar, so the embedded form covers
-            ' neither.
+            ' Starts below the menu bar so the embedded form does not cover the menu, and ends at the
+            ' bottom of the window.
             anzeigeformular.Top = MenuLeiste.Height
-            anzeigeformular.Height = Me.ClientSize.Height - MenuLeiste.Height - StatusStrip.Height
+            anzeigeformular.Height = Me.ClientSize.Height - MenuLeiste.Height
             anzeigeformular.Width = Me.Width
             anzeigeformular.Refresh()
         Catch ex As Exception

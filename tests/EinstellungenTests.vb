@@ -131,12 +131,12 @@ Public Class EinstellungenTests
         Einstellungen.cmdStammdaten.PerformClick()
         Assert.IsType(Of frmLaenderliste)(Einstform)
         Einstellungen.Close()
-        ' Über das Menü geöffnet liegen die Einstellungen zwischen Menü und Statusleiste.
+        ' Über das Menü geöffnet reichen die Einstellungen vom Menü bis zum unteren Rand des Fensters.
         Dim Hauptform As New frmHauptform
         Hauptform.Show()
         Klicken(Hauptform, "ToolStripMenuItemKonfigurationEinstellungen_Click")
         Hauptform.Hide()
-        Assert.Equal(Hauptform.StatusStrip.Top, Hauptform.anzeigeformular.Bottom)
+        Assert.Equal(Hauptform.ClientSize.Height, Hauptform.anzeigeformular.Bottom)
     End Sub
 
     <Fact>
