@@ -23,7 +23,7 @@ Public Class FrmEinstReorgFBSql
 
     Private Sub FrmEinstReorgFBSql_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        Protokoll.WriteEntry("Modul: Einstellungen->Reorg FBSQL wurde aufgerufen", 999)
+        Protokoll.WriteEntry("Modul: Einstellungen->Reorg FBSQL wurde aufgerufen", ProtokollEbene.Oberste)
 
         ' Saved field values are loaded before the defaults below, so the defaults apply only to
         ' fields still empty.
@@ -41,7 +41,7 @@ Public Class FrmEinstReorgFBSql
             mdlSahne.FBDataBaseConnection_for_Reorg = mdlFBDatenbank.FB_Tabellen
         End If
 
-        mdlFBDatenbank.FBFillDataset("SHOWTABLES", 12, "", "SELECT RDB$RELATION_NAME FROM RDB$RELATIONS", "", mdlSahne.FBDataBaseConnection_for_Reorg, Nothing)
+        mdlFBDatenbank.FBFillDataset("SHOWTABLES", FBDataAdapter_ShowTables, "", "SELECT RDB$RELATION_NAME FROM RDB$RELATIONS", "", mdlSahne.FBDataBaseConnection_for_Reorg, Nothing)
 
         For Each myrow As DataRow In mdlFBDatenbank.FBDataset.Tables("SHOWTABLES").Rows
             Dim s As String
@@ -245,12 +245,12 @@ Public Class FrmEinstReorgFBSql
         ' The count includes blank lines; those are skipped only in the loop below.
         Meldung = "Es wurden insgesamt: " & SQLStringArray.Length & " SQL Abfragen gefunden." & vbNewLine
         Meldung = Meldung & "Sollen diese wirklich ausgeführt werden?"
-        mdlAllgemein.Protokoll.WriteEntry(Meldung, 999)
+        mdlAllgemein.Protokoll.WriteEntry(Meldung, ProtokollEbene.Oberste)
 
         myresult = MessageBox.Show(Meldung, "SQL Statements ausführen?", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         If myresult = DialogResult.No Then Exit Sub
 
-        mdlAllgemein.Protokoll.WriteEntryProcedure("SQLStatements: Ja wurde angeklickt.", 999)
+        mdlAllgemein.Protokoll.WriteEntryProcedure("SQLStatements: Ja wurde angeklickt.", ProtokollEbene.Oberste)
 
         Try
             For Each SQLString In SQLStringArray
@@ -260,7 +260,7 @@ Public Class FrmEinstReorgFBSql
                     ' der Eintrag ist gefüllt
                     Meldung = "Folgendes SQL Statement wird nun ausgeführt:" & vbNewLine
                     Meldung = Meldung & SQLString
-                    mdlAllgemein.Protokoll.WriteEntry(SQLString, 999)
+                    mdlAllgemein.Protokoll.WriteEntry(SQLString, ProtokollEbene.Oberste)
 
                     mdlFBDatenbank.FBExecuteSQLNonQuery(SQLString, mdlSahne.FBDataBaseConnection_for_Reorg)
                 End If
@@ -269,7 +269,7 @@ Public Class FrmEinstReorgFBSql
 
         End Try
         Meldung = "Alle SQL Statements wurden ausgeführt" & vbNewLine
-        mdlAllgemein.Protokoll.WriteEntry(Meldung, 999)
+        mdlAllgemein.Protokoll.WriteEntry(Meldung, ProtokollEbene.Oberste)
 
         Meldung = Meldung & "Prüfen Sie das Protokoll auf eventuelle Fehler."
         MessageBox.Show(Meldung)

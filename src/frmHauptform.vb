@@ -39,7 +39,7 @@ Public Class frmHauptform
 
         If Not IO.File.Exists(Datei) Then
             Meldung = "Kann Hilfedatei: " & Datei & " nicht finden."
-            Protokoll.WriteEntry("ToolStripMenuItemHilfedateiAufrufen: " & Meldung, 999)
+            Protokoll.WriteEntry("ToolStripMenuItemHilfedateiAufrufen: " & Meldung, ProtokollEbene.Oberste)
             MsgBox(Meldung)
         Else
             ' If no program is registered for PDF files, the error is ignored and nothing opens.
@@ -112,7 +112,7 @@ Public Class frmHauptform
 
         Updatecheck.URL_PHP_BETA = ""
         Updatecheck.URL_PHP_FULL = "https://www.vendor.example/Dateien/V5/Sahne/Sahne.php"
-        Updatecheck.CurrentFullVersion = 2026
+        Updatecheck.CurrentFullVersion = InterneProgrammVersionNummerKurz
 
         Updatecheck.ChangeURLPath = "https://www.vendor.example/Dateien/V5/Sahne/SahneChange.TXT"
 

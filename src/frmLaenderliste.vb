@@ -11,7 +11,7 @@ Public Class frmLaenderliste
 
         ' Sorted by the ISO code in the query, not in the grid: under Mono a grid sorted on a column
         ' copies an edit of that column into the rows it moves past.
-        FBFillDataset("LAENDER", 100, "", "", "ISOKENNZ", Nothing, Nothing)
+        FBFillDataset("LAENDER", FBDataadapter_LAENDER, "", "", "ISOKENNZ", Nothing, Nothing)
         ' Table names are matched without regard to case, so "LAender" finds the LAENDER table.
         dgvLaender.DataSource = FBDataset.Tables("LAender")
 
@@ -63,8 +63,8 @@ Public Class frmLaenderliste
 
         ' Grid edits are written first, so they are not lost when the table is reloaded below.
         Me.BindingContext(dgvLaender.DataSource).EndCurrentEdit()
-        FBDataAdapter(100).UpdateCommand = New FbCommandBuilder(FBDataAdapter(100)).GetUpdateCommand
-        FBDataAdapter(100).Update(FBDataset, "LAENDER")
+        FBDataAdapter(FBDataadapter_LAENDER).UpdateCommand = New FbCommandBuilder(FBDataAdapter(FBDataadapter_LAENDER)).GetUpdateCommand
+        FBDataAdapter(FBDataadapter_LAENDER).Update(FBDataset, "LAENDER")
 
         sqltext = "INsert into LAENDER (BEZ) values (@BEZ);"
         cmd = New FbCommand(sqltext, FB_Tabellen)
@@ -88,8 +88,8 @@ Public Class frmLaenderliste
 
         ' The row being edited is committed first; otherwise its last change would not be saved.
         Me.BindingContext(dgvLaender.DataSource).EndCurrentEdit()
-        FBDataAdapter(100).UpdateCommand = New FbCommandBuilder(FBDataAdapter(100)).GetUpdateCommand
-        FBDataAdapter(100).Update(FBDataset, "LAENDER")
+        FBDataAdapter(FBDataadapter_LAENDER).UpdateCommand = New FbCommandBuilder(FBDataAdapter(FBDataadapter_LAENDER)).GetUpdateCommand
+        FBDataAdapter(FBDataadapter_LAENDER).Update(FBDataset, "LAENDER")
 
         FBFormulardatenSavePure_Tabname(Me, "BPPARAMETER", 1, Nothing)
 

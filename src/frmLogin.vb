@@ -47,7 +47,7 @@ Public Class frmLogin
 
 
             Meldung &= FBcsb.Database & vbNewLine
-            Protokoll.WriteEntry("frmHauptform_Load: " & Meldung, 999)
+            Protokoll.WriteEntry("frmHauptform_Load: " & Meldung, ProtokollEbene.Oberste)
             MsgBox(Meldung, vbInformation, "FEHLER!")
             Me.Close()
             Programm_beenden()
@@ -90,7 +90,7 @@ Public Class frmLogin
         FBCreateTableField("PRUEFUNG", "ARTIKELART", FBFeldtypen.TEXT, True, 50, False, Nothing)
         Dezimaltrennerzeichen_Pruefen()
         frmSplashScreen.Left = 2
-        If (CheckForUpdate("https://www.softwarehaus.example/Dateien/V5/Sahne/Sahne.php", 2026) = True) Then
+        If (CheckForUpdate("https://www.softwarehaus.example/Dateien/V5/Sahne/Sahne.php", InterneProgrammVersionNummerKurz) = True) Then
             Meldung = "Eine neue Programmversion ist verfügbar." & vbNewLine & "https://www.softwarehaus.example"
             MessageBox.Show(Meldung, "Neue Version verfügbar", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, 0, False)
         End If
@@ -139,15 +139,15 @@ Public Class frmLogin
             Catch ex As Exception
 
             End Try
-            Protokoll.WriteEntry("frmlogin_cmdOK: " & Meldung, 999)
+            Protokoll.WriteEntry("frmlogin_cmdOK: " & Meldung, ProtokollEbene.Oberste)
             DialogResult = MessageBox.Show(Meldung, "Ungültige Lizenz", MessageBoxButtons.OKCancel, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, 0, False)
             If (DialogResult = Windows.Forms.DialogResult.Cancel) Then
-                Protokoll.WriteEntry("Das Programm wurde beendet.", 999)
+                Protokoll.WriteEntry("Das Programm wurde beendet.", ProtokollEbene.Oberste)
                 Protokoll.Close()
                 Me.Close()
                 Exit Sub
             Else
-                Protokoll.WriteEntry("Das Programm startet im DEMO Modus - das wurde bestätigt.", 999)
+                Protokoll.WriteEntry("Das Programm startet im DEMO Modus - das wurde bestätigt.", ProtokollEbene.Oberste)
             End If
         End If
         If (BPInitialisieren(txtBPAnmeldename.Text, txtBPKennwort.Text, txtBPMandant.Text, txtBPFirmenname.Text, "NEXT") = False) Then
@@ -164,7 +164,7 @@ Public Class frmLogin
             If (DateAdd(DateInterval.Day, +15, Now) > SAHNELizenz.Endedatum) Then
                 Dim LizenzTage As Long = DateDiff(DateInterval.Day, Now, SAHNELizenz.Endedatum) + 1
                 Meldung = "Die Lizenz von Sahne läuft in " & LizenzTage & " Tagen ab - bitte setzen Sie sich rechtzeitig mit der Firma Musterfirma GmbH in Verbindung." & vbNewLine & "Das Programm wird sonst nicht starten."
-                Protokoll.WriteEntry("frmlogin_cmdOK: " & Meldung, 999)
+                Protokoll.WriteEntry("frmlogin_cmdOK: " & Meldung, ProtokollEbene.Oberste)
                 MessageBox.Show(Meldung, "Lizenzablauf...", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, 0, False)
             End If
         End If
@@ -202,7 +202,7 @@ fehler:
         Meldung = "Fehler."
 
         If (IsNothing(Protokoll) = False) Then
-            Protokoll.WriteEntry("Login: OK: " & Meldung, 999)
+            Protokoll.WriteEntry("Login: OK: " & Meldung, ProtokollEbene.Oberste)
         End If
         BPAPP_ComObject_loeschen(True)
 

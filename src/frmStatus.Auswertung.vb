@@ -201,9 +201,9 @@ Partial Public Class frmStatus
         Dim FWFakBWFAk As Double = 1
         Rechnungswert = 1
 
-        ' Log entries with 999 are written throughout. Errors that need correction go through
-        ' WriteErrorEntry.
-        mdlAllgemein.Protokoll.WriteEntry("Auswertung gestartet." & vbCrLf, 999)
+        ' Log entries are written with ProtokollEbene.Oberste throughout. Errors that need
+        ' correction go through WriteErrorEntry.
+        mdlAllgemein.Protokoll.WriteEntry("Auswertung gestartet." & vbCrLf, ProtokollEbene.Oberste)
 
         'Bestimmen des ersten Monatstages!
         Select Case tmpStr.ToUpper
@@ -264,7 +264,7 @@ Partial Public Class frmStatus
                 Meldung += "Prüfung von exportierten Waren nach Einträgen in folgender Infoblatt Bezeichnung: " & InfobBez
         End Select
 
-        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
         ' One pass per Vorgangart slot plus one pass for the import, each with one step per day.
         ' Example: 4 slots and 30 days give 5 * 30 = 150 steps.
         iMaxDatensaetze = (Vorgangmaxanzahl + 1) * Anzahl_Tage
@@ -309,7 +309,7 @@ Partial Public Class frmStatus
                     Meldung = "***************************" & vbCrLf & "Exportierte Waren: Vorgangart: " & Vorgangart4 & " wird geprüft."
             End Select
 
-            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
             For auswtag = 1 To Anzahl_Tage
 
@@ -325,7 +325,7 @@ Partial Public Class frmStatus
                 ' goes to the Else branch.
                 BPVorgangarchiv.KeyFieldCount = 2
                 Meldung = "Prüfdatum: " & HlpVgPosDatum
-                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
                 If BPVorgangarchiv.GotoKey() Then
 
@@ -334,7 +334,7 @@ Partial Public Class frmStatus
                     Do While mdlAllgemein.IntegerNotDBNull(BPVorgangarchiv_Art.Value, 0) = iTmpKz And mdlAllgemein.DateNOTDBNull(BPVorgangarchiv_Dat.Value, #1/1/1900#) = HlpVgPosDatum And Not BPVorgangarchiv.Eof
                         vVorgang = mdlAllgemein.StringNOTDBNull(BPVorgangarchiv_Belegnr.Text, "")
                         Meldung = "Vorgang gefunden: " & vVorgang & " - " & mdlAllgemein.StringNOTDBNull(bpvorgangarchiv_ReNa1.Text, "") & " - " & mdlAllgemein.StringNOTDBNull(bpvorgangarchiv_ReNa2.Text, "")
-                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
                         'Bestimmen des Währungsfaktors
                         FrWFak = 1
@@ -379,15 +379,15 @@ Partial Public Class frmStatus
                             Meldung += mdlAllgemein.StringNOTDBNull(BPVorgangArchiv_VIBL_KUBEZ.Text, "").ToUpper
                             Meldung += "* wird gegengeprüft mit der gesuchten Infoblattbezeichnung: *"
                             Meldung += InfobBez.ToUpper
-                            mdlAllgemein.Protokoll.WriteEntry(Meldung, 999)
+                            mdlAllgemein.Protokoll.WriteEntry(Meldung, ProtokollEbene.Oberste)
 
                             ' The name is compared case-insensitively. The text "NICHT" checked
                             ' below must match exactly, including case.
                             If BPVorgangArchiv_VIBL_KUBEZ.Text.ToUpper = InfobBez.ToUpper Then
                                 sKUBezeich = mdlAllgemein.StringNOTDBNull(BPVorgangArchiv_VIBL_Text.Text, "")
-                                mdlAllgemein.Protokoll.WriteEntry("Gefundener Infoblatteintrag: *" & sKUBezeich & "*", 999)
+                                mdlAllgemein.Protokoll.WriteEntry("Gefundener Infoblatteintrag: *" & sKUBezeich & "*", ProtokollEbene.Oberste)
                             Else
-                                mdlAllgemein.Protokoll.WriteEntry("Gefundene Infoblattbezeichnung passt nicht.", 999)
+                                mdlAllgemein.Protokoll.WriteEntry("Gefundene Infoblattbezeichnung passt nicht.", ProtokollEbene.Oberste)
                             End If
                             BPVorgangArchiv_VIBL.Next()
                         Loop
@@ -438,7 +438,7 @@ Partial Public Class frmStatus
                         ' the report.
                         If sKUBezeich = "NICHT" Then
                             Meldung = "Laut Infoblatteintrag im Vorgang: " & mdlAllgemein.StringNOTDBNull(BPVorgangarchiv_Belegnr.Text, "") & " soll der Vorgang NICHT gemeldet werden."
-                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
                         Else
 
@@ -446,12 +446,12 @@ Partial Public Class frmStatus
                             ' skipped.
                             If Land = 0 Then
                                 Meldung = "Auswertung nach Infoblatteintrag beim Vorgang - bei diesem Vorgang ist aber kein Land hinterlegt: " & mdlAllgemein.StringNOTDBNull(BPVorgangarchiv_Belegnr.Text, "")
-                                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                 GoTo Abbruch_VORGANG
                             End If
 
                             Meldung = "Gefundenes Land: " & Land.ToString
-                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
                             'testen ob das Land existiert und ein EU-Land ist
                             BPGlobalData_Lae.Indices("Nr").Select()
@@ -466,7 +466,7 @@ Partial Public Class frmStatus
                             Else
                                 If Not mdlAllgemein.BooleanNotDBnull(BPGlobalData_Lae_EUkz.Value, False) Then
                                     Meldung = "Das gefundene Land ist KEIN EU-Land und somit nicht zu melden."
-                                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                     GoTo Abbruch_VORGANG
                                 End If
                             End If
@@ -474,7 +474,7 @@ Partial Public Class frmStatus
                             ' by country number 276 or by the code "DE".
                             If Land = 276 Or Landkennzeichen = "DE" Then
                                 Meldung = "Das gefundene Land ist Deutschland und somit nicht zu melden."
-                                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                 GoTo Abbruch_VORGANG
                             End If
 
@@ -483,11 +483,11 @@ Partial Public Class frmStatus
                             If YNBesondererVorgang = True Then
                                 If Trim(mdlAllgemein.StringNOTDBNull(BPVorgangArchiv_UStId.Text, "")) = "" Then
                                     Meldung = "Es sollen nur Vorgänge übernommen werden, die eine UstdID hinterlegt haben - bei diesem Vorgang ist das nicht der Fall."
-                                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                     GoTo Abbruch_VORGANG
                                 Else
                                     Meldung = "Im Vorgang wurde die UstdID: " & Trim(mdlAllgemein.StringNOTDBNull(BPVorgangArchiv_UStId.Text, "")) & " gefunden - der Vorgang wird übernommen."
-                                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                 End If
                             End If
 
@@ -529,7 +529,7 @@ Partial Public Class frmStatus
                             ' first position of another document.
                             If Not BPVorgangpositionArchiv.GotoKey() Then
                                 Meldung = "Keine Vorgangpositionen gefunden - nichts zu melden."
-                                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                 GoTo Abbruch_VORGANG
                             End If
 
@@ -549,13 +549,13 @@ Partial Public Class frmStatus
                                     GoTo Abbruch_POSITION
                                 End If
                                 Meldung = "--- Artikelnummer in Bearbeitung: " & artNr
-                                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
                                 ' Positions that are parts of a bill of materials are skipped.
                                 ' Only the head article of the list is reported.
                                 If mdlAllgemein.BooleanNotDBnull(BPVorgangpositionArchiv_ArtSLiPosKz.Value, False) Then
                                     Meldung = "Dieser Artikel ist Bestandteil eines Artikels mit Stückliste - er wird nicht übernommen."
-                                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                     GoTo Abbruch_POSITION
                                 End If
 
@@ -586,61 +586,61 @@ Partial Public Class frmStatus
                                     Case 90
                                         'Teilzahlungsartikel
                                         Meldung = "Der Artikel ist ein 'Teilzahlungsartikel' - das wird nicht übermittelt."
-                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                         GoTo Abbruch_POSITION
                                     Case 80
                                         'Zuschlagartikel
                                         Meldung = "Der Artikel ist ein 'Zuschlagartikel' - das wird nicht übermittelt."
-                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                         GoTo Abbruch_POSITION
                                     Case 50
                                         'Rabattartikel
                                         Meldung = "Der Artikel ist ein 'Rabattartikel' - das wird nicht übermittelt."
-                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                         GoTo Abbruch_POSITION
                                     Case 40
                                         'Rabattartikel
                                         Meldung = "Der Artikel ist ein 'Rabattartikel' - das wird nicht übermittelt."
-                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                         GoTo Abbruch_POSITION
                                     Case 20
                                         'Floskelartikel
                                         Meldung = "Der Artikel ist ein 'Floskelartikel' - das wird nicht übermittelt."
-                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                         GoTo Abbruch_POSITION
                                     Case 10
                                         'Frachtartikel
                                         Meldung = "Der Artikel ist ein 'Frachtartikel' - das wird nicht übermittelt."
-                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                         GoTo Abbruch_POSITION
                                     Case 70
                                         'Kaufvertragsartikel
                                         Meldung = "Der Artikel ist ein 'Rabattartikel' - er wird übermittelt"
-                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                     Case 30
                                         'Servicevertragsartikel
                                         Meldung = "Der Artikel ist ein 'Servicevertragsartikel' - er wird übermittelt"
-                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                     Case 5
                                         'Kopfartikel-Variante für Variantenartikel
                                         Meldung = "Der Artikel ist ein 'Variantenartikel' - er wird übermittelt"
-                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                     Case 1
                                         'Kopfartikel-Variante für Stücklistenartikel
                                         Meldung = "Der Artikel ist ein 'Stücklistenartikel' - er wird übermittelt"
-                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                     Case 0
                                         'Standardartikel
 
                                         'Prüfen, ob der Artikel ein Hauptartikel von Varianten ist --> Nicht übermitteln!
                                         If mdlBPNext.BPAnzahl_freigeschalteter_Artikelvarianten > 0 AndAlso mdlAllgemein.BooleanNotDBnull(BPARTIKEL_VARIANTENKZ.Value, False) Then
                                             Meldung = "Der Artikel ist ein Hauptartikel von Varianten - er wird nicht übermittelt."
-                                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                             GoTo Abbruch_POSITION
                                         End If
 
                                         Meldung = "Der Artikel ist ein 'Standardartikel' - er wird übermittelt."
-                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                 End Select
 
                                 SQLBefehl = "Insert into Meldung (artnr,eigenmasse,geschaeftsart,lieferant,masseinheit,pruefdatum,rechnungswert,ursprungsland,Ursprungsregion,versendungsland,warennummer,verkehrsrichtung)"
@@ -686,7 +686,7 @@ Partial Public Class frmStatus
                                         ' 78" becomes "12345678".
                                         warennr = Replace(mdlAllgemein.StringNOTDBNull(BPArtikel.Fields.Item(ArtSelStatWarNr).Text, ""), " ", "").Trim
                                     Catch ex As Exception
-                                        mdlAllgemein.Protokoll.WriteEntryProcedure("Ein Fehler ist aufgetreten die stat. Warennummer des Artikels auszulesen: " & ex.Message, 999)
+                                        mdlAllgemein.Protokoll.WriteEntryProcedure("Ein Fehler ist aufgetreten die stat. Warennummer des Artikels auszulesen: " & ex.Message, ProtokollEbene.Oberste)
                                         warennr = ""
                                     End Try
                                     If warennr = "" Then
@@ -780,7 +780,7 @@ Partial Public Class frmStatus
                                     Meldung = "Keine Ursprungsregion gefunden."
                                 End If
 
-                                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
                                 insertCommand.Parameters.AddWithValue("@ursprungsregion", szUrsprungsregion)
 
@@ -797,7 +797,7 @@ Partial Public Class frmStatus
                                         Meldung = "Menge gefunden: " & PositionsGewicht.ToString
                                     End If
 
-                                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
                                     ' A setting starting with "GEW" takes the article's weight
                                     ' field. Any other setting names the article field that holds
@@ -809,16 +809,16 @@ Partial Public Class frmStatus
                                         ' row with weight 0.
                                         If EigenMasse = 0 Then
                                             Meldung = "Kein Gewicht gefunden beim Artikel."
-                                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                             GW_IsError = True
                                         Else
                                             Meldung = "Gewicht in Artikel: GEWICHT: " & EigenMasse.ToString & " - Menge: " & PositionsGewicht.ToString
                                         End If
 
-                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                         EigenMasse = PositionsGewicht * EigenMasse
                                         Meldung = "Übernommenes Gewicht: " & EigenMasse.ToString
-                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                     Else
                                         EigenMasse = mdlAllgemein.DoubleNOTDBNull(BPArtikel.Fields.Item(ArtGewStehtIn).Value, 0.0)
                                         If EigenMasse = 0 Then
@@ -828,11 +828,11 @@ Partial Public Class frmStatus
                                             Meldung = "Gewicht in Selektionsfeld: GEWICHT: " & EigenMasse.ToString & " - Menge: " & PositionsGewicht.ToString
                                         End If
 
-                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
                                         EigenMasse = PositionsGewicht * EigenMasse
                                         Meldung = "Übernommenes Gewicht: " & EigenMasse.ToString
-                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                     End If
 
                                     ' The weight unit from ArtGewichtIn was upper-cased when it
@@ -860,7 +860,7 @@ Partial Public Class frmStatus
                                     PositionsGewicht = mdlAllgemein.DoubleNOTDBNull(BPVorgangpositionArchiv.Fields.Item("Mge").Value, 0.0)
                                     Meldung = "Den Artikel gibt es nicht - es kann kein Gewicht geholt werden."
                                 End If
-                                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
                                 insertCommand.Parameters.AddWithValue("@eigenmasse", EigenMasse)
                                 ' The setting is matched by its exact text. For any other setting
@@ -877,7 +877,7 @@ Partial Public Class frmStatus
                                         insertCommand.Parameters.AddWithValue("@masseinheit", Math.Round(PositionsGewicht, 0))
                                 End Select
 
-                                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
                                 'Übernahme der Vorgangposition
                                 If Lizenz Then
@@ -900,7 +900,7 @@ Partial Public Class frmStatus
                                     Else
                                         insertCommand.Dispose()
                                         Meldung = "*****   DEMO VERSION - Datensatz wurde nicht übernommen!"
-                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                     End If
 
                                     ' The counter also grows for positions that were not inserted,
@@ -962,7 +962,7 @@ Abbruch_VORGANG:
                     Loop
                 Else
                     Meldung = "Kein Vorgang (Prüfvorgangart) gefunden."
-                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                 End If
 
                 ' Progress counts one step per day and Vorgangart. Cancellation is checked only
@@ -988,7 +988,7 @@ Abbruch_VORGANG:
         WorkerHelper.Meldung = Meldung
         worker.ReportProgress(0, WorkerHelper)
         Meldung = vbCrLf & "importierte Ware wird geprüft ***********************************************************" & vbCrLf
-        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
         ' BPArtikel keeps the index Nr for the whole import pass. The GotoKey below relies on it.
         BPHistory.Indices("Dat").Select()
@@ -1002,7 +1002,7 @@ Abbruch_VORGANG:
             HlpVgPosDatum = DateAdd(DateInterval.Day, auswtag, ersteTagVergangenerMonat)
 
             Meldung = "Prüfdatum: " & HlpVgPosDatum
-            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
             BPHistory.SetKey()
             BPHistory.KeyFieldCount = 1
             ' The date is given as text for the key. The loop below reads records until this text
@@ -1011,10 +1011,10 @@ Abbruch_VORGANG:
 
             If Not BPHistory.GotoKey Then
                 Meldung = "Kein Vorgang an diesem Tag gefunden."
-                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
             Else
                 Meldung = "An diesem Tag wurden Vorgänge gefunden."
-                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
                 Do While Not BPHistory.Eof And BPHistory_Dat.AsString = HlpVgPosDatum
 
@@ -1027,19 +1027,19 @@ Abbruch_VORGANG:
                     vVorgang = mdlAllgemein.StringNOTDBNull(BPHistory_Belegnr.Text, "")
                     Meldung = "---------------------"
 
-                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                     ' VORGANGFILTER is a prefix of the document number, compared
                     ' case-insensitively. An empty filter keeps every document.
                     If sTmp <> "" Then
                         If Not vVorgang.ToUpper.StartsWith(sTmp.ToUpper) Then
                             Meldung = "Ein Vorgang wurde gefunden - er passt aber nicht zum Vorgangfilter - der Vorgang wird nicht übernommen."
-                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                             GoTo Abbruch_VORGANGARCHIV_INNER
                         End If
                     End If
 
                     Try
-                        Betrag = BPHistory.Fields.Item("EPreisBG").GetEditObject(CType(2, EditTyp))
+                        Betrag = BPHistory.Fields.Item("EPreisBG").GetEditObject(EditTyp.etBetrag)
                     Catch ex As Exception
 
                     End Try
@@ -1054,13 +1054,13 @@ Abbruch_VORGANG:
                     ' position without an error row.
                     If Not BPAdressen.GotoKey() Then
                         Meldung = "Die Adressnummer: " & BPHistory_AdrNr.Text & " kann nicht als gültige Adresse gefunden werden. Position wird nicht gemeldet."
-                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                         GoTo Abbruch_POSITION_INNER
                     End If
 
                     If Not mdlAllgemein.BooleanNotDBnull(BPAdressen_AuslKdEUKz.Value, False) Then
                         Meldung = "Die Adressnummer: " & BPHistory_AdrNr.Text & " ist kein EU Lieferant. Position wird nicht gemeldet."
-                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                         GoTo Abbruch_POSITION_INNER
                     End If
                     BPMandant_Sts.Indices("Bez").Select()
@@ -1069,17 +1069,17 @@ Abbruch_VORGANG:
 
                     If Not BPMandant_Sts.GotoKey Then
                         Meldung = "Zur Adresse: " & BPHistory_AdrNr.Text & " kann keine Statusinformation bzgl. Debitor / Kreditor abgerufen werden. Position wird nicht gemeldet."
-                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                         GoTo Abbruch_POSITION_INNER
                     End If
 
                     If Not mdlAllgemein.BooleanNotDBnull(BPMandant_Sts_KredDebKz.Value, False) Then
                         Meldung = "Die Adresse: " & BPHistory_AdrNr.Text & " ist kein Kreditor (Lieferant). Position wird nicht gemeldet."
-                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                         GoTo Abbruch_POSITION_INNER
                     End If
                     Meldung = "Die gefundene Adresse: " & BPHistory_AdrNr.Text & " ist ein Kreditor (Lieferant) mit EU Kennzeichen."
-                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
                     'Artikel für die Position finden
                     BPArtikel.First()
@@ -1093,7 +1093,7 @@ Abbruch_VORGANG:
 
                     If BPArtikel.GotoKey Then
                         Meldung = "Gefundener Artikel: " & mdlAllgemein.StringNOTDBNull(BPARTIKEL_ARTNR.Text, "")
-                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                         ' The origin country comes from the article field named in ArtSelULand. An
                         ' empty value flags the position, so only an artikelfehler row is written
                         ' for it.
@@ -1102,16 +1102,16 @@ Abbruch_VORGANG:
                         If szUrsprungsland = "" Then
                             IMFehlerUsprLand = True
                             Meldung = "Artikel: " & mdlAllgemein.StringNOTDBNull(BPHistory_ArtNr.Text, "") & " wurde gefunden - kein Ursprungsland dazu gefunden. --> Keine Auswertung möglich."
-                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                         Else
                             Meldung = "Artikel: " & mdlAllgemein.StringNOTDBNull(BPHistory_ArtNr.Text, "") & " wurde gefunden - Ursprungsland dazu: " & szUrsprungsland
-                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                         End If
                     Else
                         ' An unknown article is skipped. All flags are still false here, so no
                         ' artikelfehler row is written.
                         Meldung = "Der Artikel: " & LocFehlerEintrag & " wurde nicht gefunden."
-                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                         GoTo Abbruch_POSITION_INNER
                     End If
 
@@ -1123,7 +1123,7 @@ Abbruch_VORGANG:
                     If warennr = "" Then
                         YNFehlerWarennum = True
                         Meldung = mdlAllgemein.StringNOTDBNull(BPARTIKEL_ARTNR.Text, "") & " Keine stat. Warennummer bei diesem Artikel gefunden. Position wird nicht gemeldet."
-                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                     Else
                         ' As in the export check, blanks were removed first. Numbers shorter than
                         ' 8 digits are not flagged here.
@@ -1132,7 +1132,7 @@ Abbruch_VORGANG:
                             If InStr(costInternCheck, Mid(warennr, costInternind, 1)) = 0 Then
                                 YNFehlerWarennum = True
                                 Meldung = "Ungültige Zeichen gefunden in der gefunden Warennummer: " & warennr
-                                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                                mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                 Exit For
                             End If
                         Next
@@ -1140,7 +1140,7 @@ Abbruch_VORGANG:
                         If Len(warennr) > 8 Then
                             YNFehlerWarennum = True
                             Meldung = "Stat. Warennummer länger als 8 Zeichen --> Fehler!"
-                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                         End If
 
                         SQLStrToID = "Select ID from Stammdaten where stammdaten.warennr='" & Replace(warennr, "'", "''") & "';"
@@ -1148,10 +1148,10 @@ Abbruch_VORGANG:
                         If idArt = 0 Then
                             YNFehlerWarennum = True
                             Meldung = "Kann die stat. Warennummer in den Stammdaten nicht finden."
-                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                         End If
                         Meldung = "Statistische Warennummer: " & warennr
-                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                     End If
 
                     ' Any Warennummer or origin error keeps the position out of Meldung and leads
@@ -1162,7 +1162,7 @@ Abbruch_VORGANG:
                     End If
 
                     Meldung = "Ursprungsland: " & szUrsprungsland & " - Ursprungsregion: " & szUrsprungsregion & " - Warennummer: " & warennr & vbCrLf
-                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
                     SQLBefehl = "Insert into Meldung (artnr , eigenmasse , geschaeftsart , lieferant , masseinheit , pruefdatum , rechnungswert , ursprungsland , Ursprungsregion , versendungsland , warennummer , verkehrsrichtung ) values  "
                     SQLBefehl += " ( @artnr , @eigenmasse , @geschaeftsart , @lieferant , @masseinheit , @pruefdatum , @rechnungswert , @ursprungsland, @ursprungsregion , @versendungsland , @warennummer , @verkehrsrichtung) ;"
@@ -1203,7 +1203,7 @@ Abbruch_VORGANG:
                     EigenMasse = 0
 
                     Meldung = "Gefundene Menge: " & mdlAllgemein.DoubleNOTDBNull(BPHistory_BuchMge.Value, 0.0).ToString
-                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                     PositionsGewicht = mdlAllgemein.DoubleNOTDBNull(BPHistory_BuchMge.Value, 0.0)
 
                     If ArtGewStehtIn.ToUpper.StartsWith("GEW") Then
@@ -1215,14 +1215,14 @@ Abbruch_VORGANG:
                         EigenMasse = mdlAllgemein.DoubleNOTDBNull(BPArtikel.Fields.Item(ArtGewStehtIn).Value, 0.0)
                         If EigenMasse = 0 Then
                             Meldung = "Kein Gewicht gefunden beim Artikel."
-                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                            mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                             GW_IsError = True
                         End If
                         Meldung = "Gewicht steht im Selektionsfeld: " & EigenMasse.ToString & " gefundene Buchungsmenge: " & PositionsGewicht.ToString & vbCrLf
                         EigenMasse = PositionsGewicht * EigenMasse
                         Meldung += "Übernommenes Gewicht: " & EigenMasse.ToString
 
-                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                        mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                     End If
 
                     Select Case GewichtIn
@@ -1237,7 +1237,7 @@ Abbruch_VORGANG:
                     End Select
                     EigenMasse = Math.Round(EigenMasse, 0)
                     Meldung += vbCrLf & "gerundetes Gewicht: " & EigenMasse.ToString
-                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                     insertCommand.Parameters.AddWithValue("@eigenmasse", EigenMasse)
 
                     ' For the special setting the rounded total weight is sent. Otherwise the
@@ -1250,7 +1250,7 @@ Abbruch_VORGANG:
                             Meldung = "Masseinheit: " & besondereMasseinheit & " --> Besondere Masseinheit (Menge): " & PositionsGewicht
                             insertCommand.Parameters.AddWithValue("@masseinheit", PositionsGewicht)
                     End Select
-                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, 999)
+                    mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
                     'Übernahme der Vorgangposition keine Prüfung der Artikel auf Meldepflicht
                     If Lizenz Then
@@ -1373,14 +1373,14 @@ Abbruch_VORGANGARCHIV_INNER:
             mdlFBDatenbank.FBExecuteSQLNonQuery(SQLBefehl, Nothing)
             SQLBefehl = "Delete from Vorgang where Vorgang.ExportImport='IMPORT';"
             mdlFBDatenbank.FBExecuteSQLNonQuery(SQLBefehl, Nothing)
-            mdlAllgemein.Protokoll.WriteEntry("Da nur EXPORT Meldungen gewünscht sind wurden die Import-Meldungen aus der Liste der zu meldenen Artikel entfernt.", 999)
+            mdlAllgemein.Protokoll.WriteEntry("Da nur EXPORT Meldungen gewünscht sind wurden die Import-Meldungen aus der Liste der zu meldenen Artikel entfernt.", ProtokollEbene.Oberste)
 
         ElseIf Not AuswertungExport And AuswertungImport Then
             SQLBefehl = "Delete from Meldung where Meldung.Verkehrsrichtung='EX';"
             mdlFBDatenbank.FBExecuteSQLNonQuery(SQLBefehl, Nothing)
             SQLBefehl = "Delete from Vorgang where Vorgang.ExportImport='EXPORT';"
             mdlFBDatenbank.FBExecuteSQLNonQuery(SQLBefehl, Nothing)
-            mdlAllgemein.Protokoll.WriteEntry("Da nur IMPORT Meldungen gewünscht sind wurden die Export-Meldungen aus der Liste der zu meldenden Artikel entfernt.", 999)
+            mdlAllgemein.Protokoll.WriteEntry("Da nur IMPORT Meldungen gewünscht sind wurden die Export-Meldungen aus der Liste der zu meldenden Artikel entfernt.", ProtokollEbene.Oberste)
 
         End If
 

@@ -230,7 +230,7 @@ Partial Public Class frmStatus
         ' above.
         If FBGetRecordcount("MELDUNG") = 0 Then
             Meldung = "Es konnten keine Meldungen gefunden werden." & vbCrLf & "Prüfen Sie das Protokoll, wenn Sie der Meinung sind, dass das so nicht stimmen kann."
-            Protokoll.WriteEntry("cmdStart: " & Meldung, 999)
+            Protokoll.WriteEntry("cmdStart: " & Meldung, ProtokollEbene.Oberste)
             MessageBox.Show(Meldung, "nichts gefunden.", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, 0, False)
         Else
             Deutschland_Export()
@@ -246,7 +246,7 @@ Partial Public Class frmStatus
             ' Grouping on all four columns lists each document once for each export/import and
             ' recipient combination.
             Sql = "Select belegnr,exportimport,liempfaenger,reempfaenger from Vorgang GROUP BY BELEGNR,exportimport,liempfaenger,reempfaenger"
-            FBFillDataset("VORGANG", 130, , Sql)
+            FBFillDataset("VORGANG", FBDataadapter_Vorgang, , Sql)
 
             For Each myRow In FBDataset.Tables("Vorgang").Rows
                 s = s & StringNOTDBNull(myRow.Item("EXPORTIMPORT"), "") & " - " & StringNOTDBNull(myRow.Item("Belegnr"), "") & " - " & StringNOTDBNull(myRow.Item("ReEmpfaenger"), "") & " - " & StringNOTDBNull(myRow.Item("LiEmpfaenger"), "") & vbCrLf
@@ -274,7 +274,7 @@ Partial Public Class frmStatus
                 ' flags and Vorgang.
                 Sql = "Select artikelfehler.artnr,artikelfehler.warennr,artikelfehler.URSPRUNGSREGION,artikelfehler.URSPRUNGSLAND,artikelfehler.gewicht,artikelfehler.VORGANG "
                 Sql = Sql & " from artikelfehler group by artikelfehler.artnr, artikelfehler.warennr, artikelfehler.URSPRUNGSREGION, artikelfehler.URSPRUNGSLAND, artikelfehler.gewicht, artikelfehler.VORGANG;"
-                FBFillDataset("Artikelfehler", 140, , Sql)
+                FBFillDataset("Artikelfehler", FBDataadapter_Artikelfehler, , Sql)
 
                 sr = "In folgenden Artikeln gibt es Fehler:" & vbCrLf
                 sr = sr & "Sie können die Fehler in der Artikeldatenbank korrigieren und dann Sahne nochmals laufen lassen." & vbCrLf

@@ -83,7 +83,7 @@ Module mdlBPNext
             MsgBox(Meldung, MsgBoxStyle.Critical, "Fehler beim Zugriff auf " & BPProgrammversion)
             Return False
         End Try
-        Protokoll.WriteEntry("BPgetKundendaten: " & BPKundendaten.Firmenname & " - " & BPKundendaten.Postleitzahl & " - Version: " & BPKundendaten.Version, 999)
+        Protokoll.WriteEntry("BPgetKundendaten: " & BPKundendaten.Firmenname & " - " & BPKundendaten.Postleitzahl & " - Version: " & BPKundendaten.Version, ProtokollEbene.Oberste)
         Return True
     End Function
 
@@ -101,7 +101,7 @@ Module mdlBPNext
             MsgBox(Meldung, MsgBoxStyle.Critical, "Anmeldung am " & BPProgrammversion)
             Return False
         End Try
-        Protokoll.WriteEntry("BPInitialisieren: Angemeldet am " & BPProgrammversion & " - Firma: " & Firma & " - Mandant: " & Mandant & " - Benutzer: " & Benutzer, 999)
+        Protokoll.WriteEntry("BPInitialisieren: Angemeldet am " & BPProgrammversion & " - Firma: " & Firma & " - Mandant: " & Mandant & " - Benutzer: " & Benutzer, ProtokollEbene.Oberste)
         Return True
     End Function
 

@@ -53,11 +53,11 @@ Module mdlFBDatenbank
         Try
             FB_Tabellen = New FbConnection(csb.ToString())
             FB_Tabellen.Open()
-            Protokoll.WriteEntry("FBConnectToDatabase: Datenbank geöffnet: " & csb.Database, 999)
+            Protokoll.WriteEntry("FBConnectToDatabase: Datenbank geöffnet: " & csb.Database, ProtokollEbene.Oberste)
             Return True
         Catch ex As FbException When csb.ServerType = FbServerType.Embedded AndAlso ex.Errors.Cast(Of FbError).Any(Function(f) f.Number = 335544734)
             ' isc_io_open_err: die Datei lässt sich nicht öffnen (eine gesperrte Datenbank gibt einen anderen Fehler).
-            Protokoll.WriteEntry("FBConnectToDatabase: Datenbank " & csb.Database & " wird angelegt (" & ex.Message & ")", 999)
+            Protokoll.WriteEntry("FBConnectToDatabase: Datenbank " & csb.Database & " wird angelegt (" & ex.Message & ")", ProtokollEbene.Oberste)
         Catch ex As Exception
             Protokoll.WriteErrorEntry("FBConnectToDatabase: " & csb.Database & " - " & ex.Message)
             Return False
@@ -246,7 +246,7 @@ Module mdlFBDatenbank
     End Function
 
     Public Function FBFeldgroesse_Aendern(ByVal Tabelle As String, ByVal Feld As String, ByVal Groesse As Integer) As Boolean
-        Protokoll.WriteEntry("FBFeldgroesse_Aendern: " & Tabelle & "." & Feld & " auf " & Groesse & " Zeichen", 999)
+        Protokoll.WriteEntry("FBFeldgroesse_Aendern: " & Tabelle & "." & Feld & " auf " & Groesse & " Zeichen", ProtokollEbene.Oberste)
         Return FBExecuteSQLNonQuery("ALTER TABLE " & Tabelle & " ALTER COLUMN " & Feld & " TYPE VARCHAR(" & Groesse & ")")
     End Function
 
@@ -272,7 +272,7 @@ Module mdlFBDatenbank
                     Befehl.ExecuteNonQuery()
                 End Using
             End If
-            Protokoll.WriteEntry("FBCreateTableField: " & SQL, 999)
+            Protokoll.WriteEntry("FBCreateTableField: " & SQL, ProtokollEbene.Oberste)
         Catch ex As Exception
             Protokoll.WriteErrorEntry("FBCreateTableField: " & SQL & " - " & ex.Message)
         End Try
@@ -317,7 +317,7 @@ Module mdlFBDatenbank
         Try
             IO.Directory.CreateDirectory(Sicherungsordner)
             IO.File.WriteAllText(Skriptdatei, Skript)
-            Protokoll.WriteEntry("FBDaSiScript_erstellen: " & Skriptdatei, 999)
+            Protokoll.WriteEntry("FBDaSiScript_erstellen: " & Skriptdatei, ProtokollEbene.Oberste)
             Return True
         Catch ex As Exception
             Protokoll.WriteErrorEntry("FBDaSiScript_erstellen: " & Skriptdatei & " - " & ex.Message)

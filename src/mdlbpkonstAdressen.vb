@@ -40,7 +40,7 @@ Module mdlbpkonstAdressen
             Catch ex As Exception
                 Meldung = "Fehler beim Versuch die Tabelle Adressen zu initialisieren." & vbNewLine
                 Meldung += ex.Message
-                Protokoll.WriteEntry("BPAdressen_Initialisieren: " & Meldung, 999)
+                Protokoll.WriteEntry("BPAdressen_Initialisieren: " & Meldung, ProtokollEbene.Oberste)
                 MsgBox(Meldung, MsgBoxStyle.Critical, "Fehler beim Zugriff auf " & Sahne.mdlBPNext.BPProgrammversion)
                 Return False
             End Try

@@ -46,7 +46,7 @@ Module mdlbpkonstAnschriften
             Catch ex As Exception
                 Meldung = "Fehler beim Versuch die Tabelle Anschriften zu initialisieren." & vbNewLine
                 Meldung += ex.Message
-                Protokoll.WriteEntry("BPAnschriften_Initialisieren: " & Meldung, 999)
+                Protokoll.WriteEntry("BPAnschriften_Initialisieren: " & Meldung, ProtokollEbene.Oberste)
                 MsgBox(Meldung, MsgBoxStyle.Critical, "Fehler beim Zugriff auf " & Sahne.mdlBPNext.BPProgrammversion)
                 Return False
             End Try

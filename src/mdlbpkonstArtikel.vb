@@ -48,7 +48,7 @@ Module mdlbpkonstArtikel
             Catch ex As Exception
                 Meldung = "Fehler beim Versuch die Tabelle Artikel zu initialisieren." & vbNewLine
                 Meldung += ex.Message
-                Protokoll.WriteEntry("BPArtikel_Initialisieren: " & Meldung, 999)
+                Protokoll.WriteEntry("BPArtikel_Initialisieren: " & Meldung, ProtokollEbene.Oberste)
                 MsgBox(Meldung, MsgBoxStyle.Critical, "Fehler beim Zugriff auf " & Sahne.mdlBPNext.BPProgrammversion)
                 Return False
             End Try

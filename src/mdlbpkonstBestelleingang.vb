@@ -33,7 +33,7 @@ Module mdlbpkonstBestelleingang
             Catch ex As Exception
                 Meldung = "Fehler beim Versuch die Tabelle Bestelleingang zu initialisieren." & vbNewLine
                 Meldung += ex.Message
-                Protokoll.WriteEntry("BPBestelleingang_Initialisieren: " & Meldung, 999)
+                Protokoll.WriteEntry("BPBestelleingang_Initialisieren: " & Meldung, ProtokollEbene.Oberste)
                 MsgBox(Meldung, MsgBoxStyle.Critical, "Fehler beim Zugriff auf " & Sahne.mdlBPNext.BPProgrammversion)
                 Return False
             End Try

@@ -17,7 +17,7 @@ Module mdlbpkonstGlobalData
             Catch ex As Exception
                 Meldung = "Fehler beim Versuch die Tabelle GlobalData zu initialisieren." & vbNewLine
                 Meldung += ex.Message
-                Protokoll.WriteEntry("BPGlobalData_Initialisieren: " & Meldung, 999)
+                Protokoll.WriteEntry("BPGlobalData_Initialisieren: " & Meldung, ProtokollEbene.Oberste)
                 MsgBox(Meldung, MsgBoxStyle.Critical, "Fehler beim Zugriff auf " & Sahne.mdlBPNext.BPProgrammversion)
                 Return False
             End Try

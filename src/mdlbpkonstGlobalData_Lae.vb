@@ -36,7 +36,7 @@ Module mdlbpkonstGlobalData_Lae
             Catch ex As Exception
                 Meldung = "Fehler beim Versuch die Tabelle GlobalData.Lae zu initialisieren." & vbNewLine
                 Meldung += ex.Message
-                Protokoll.WriteEntry("BPGlobalData_Lae_Initialisieren: " & Meldung, 999)
+                Protokoll.WriteEntry("BPGlobalData_Lae_Initialisieren: " & Meldung, ProtokollEbene.Oberste)
                 MsgBox(Meldung, MsgBoxStyle.Critical, "Fehler beim Zugriff auf " & Sahne.mdlBPNext.BPProgrammversion)
                 Return False
             End Try

@@ -41,7 +41,7 @@ Module mdlbpkonstHistory
             Catch ex As Exception
                 Meldung = "Fehler beim Versuch die Tabelle History zu initialisieren." & vbNewLine
                 Meldung += ex.Message
-                Protokoll.WriteEntry("BPHistory_Initialisieren: " & Meldung, 999)
+                Protokoll.WriteEntry("BPHistory_Initialisieren: " & Meldung, ProtokollEbene.Oberste)
                 MsgBox(Meldung, MsgBoxStyle.Critical, "Fehler beim Zugriff auf " & Sahne.mdlBPNext.BPProgrammversion)
                 Return False
             End Try

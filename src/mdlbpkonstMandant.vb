@@ -18,7 +18,7 @@ Module mdlbpkonstMandant
             Catch ex As Exception
                 Meldung = "Fehler beim Versuch die Tabelle Mandant zu initialisieren." & vbNewLine
                 Meldung += ex.Message
-                Protokoll.WriteEntry("BPMandant_Initialisieren: " & Meldung, 999)
+                Protokoll.WriteEntry("BPMandant_Initialisieren: " & Meldung, ProtokollEbene.Oberste)
                 MsgBox(Meldung, MsgBoxStyle.Critical, "Fehler beim Zugriff auf " & Sahne.mdlBPNext.BPProgrammversion)
                 Return False
             End Try

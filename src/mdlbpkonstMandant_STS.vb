@@ -34,7 +34,7 @@ Module mdlbpkonstMandant_STS
             Catch ex As Exception
                 Meldung = "Fehler beim Versuch die Tabelle Mandant.STS zu initialisieren." & vbNewLine
                 Meldung += ex.Message
-                Protokoll.WriteEntry("BPMandant_STS_Initialisieren: " & Meldung, 999)
+                Protokoll.WriteEntry("BPMandant_STS_Initialisieren: " & Meldung, ProtokollEbene.Oberste)
                 MsgBox(Meldung, MsgBoxStyle.Critical, "Fehler beim Zugriff auf " & Sahne.mdlBPNext.BPProgrammversion)
                 Return False
             End Try

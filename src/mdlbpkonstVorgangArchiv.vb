@@ -57,7 +57,7 @@ Module mdlbpkonstVorgangArchiv
             Catch ex As Exception
                 Meldung = "Fehler beim Versuch die Tabelle VorgangArchiv zu initialisieren." & vbNewLine
                 Meldung += ex.Message
-                Protokoll.WriteEntry("BPVorgangArchiv_Initialisieren: " & Meldung, 999)
+                Protokoll.WriteEntry("BPVorgangArchiv_Initialisieren: " & Meldung, ProtokollEbene.Oberste)
                 MsgBox(Meldung, MsgBoxStyle.Critical, "Fehler beim Zugriff auf " & Sahne.mdlBPNext.BPProgrammversion)
                 Return False
             End Try

@@ -34,7 +34,7 @@ Module mdlbpkonstVorgangArchiv_VIBL
             Catch ex As Exception
                 Meldung = "Fehler beim Versuch die Tabelle VorgangArchiv.VIBL zu initialisieren." & vbNewLine
                 Meldung += ex.Message
-                Protokoll.WriteEntry("BPVorgangArchiv_VIBL_Initialisieren: " & Meldung, 999)
+                Protokoll.WriteEntry("BPVorgangArchiv_VIBL_Initialisieren: " & Meldung, ProtokollEbene.Oberste)
                 MsgBox(Meldung, MsgBoxStyle.Critical, "Fehler beim Zugriff auf " & Sahne.mdlBPNext.BPProgrammversion)
                 Return False
             End Try

@@ -33,7 +33,7 @@ Module mdlbpkonstVorgangarten
             Catch ex As Exception
                 Meldung = "Fehler beim Versuch die Tabelle Vorgangarten zu initialisieren." & vbNewLine
                 Meldung += ex.Message
-                Protokoll.WriteEntry("BPVorgangarten_Initialisieren: " & Meldung, 999)
+                Protokoll.WriteEntry("BPVorgangarten_Initialisieren: " & Meldung, ProtokollEbene.Oberste)
                 MsgBox(Meldung, MsgBoxStyle.Critical, "Fehler beim Zugriff auf " & Sahne.mdlBPNext.BPProgrammversion)
                 Return False
             End Try

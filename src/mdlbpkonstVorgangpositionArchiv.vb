@@ -33,7 +33,7 @@ Module mdlbpkonstVorgangpositionArchiv
             Catch ex As Exception
                 Meldung = "Fehler beim Versuch die Tabelle VorgangPositionArchiv zu initialisieren." & vbNewLine
                 Meldung += ex.Message
-                Protokoll.WriteEntry("BPVorgangpositionArchiv_Initialisieren: " & Meldung, 999)
+                Protokoll.WriteEntry("BPVorgangpositionArchiv_Initialisieren: " & Meldung, ProtokollEbene.Oberste)
                 MsgBox(Meldung, MsgBoxStyle.Critical, "Fehler beim Zugriff auf " & Sahne.mdlBPNext.BPProgrammversion)
                 Return False
             End Try
