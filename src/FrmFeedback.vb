@@ -135,7 +135,6 @@ Public Class FrmFeedback
         Dim cols As DataGridViewTextBoxColumn
         Dim dt As Date
         Dim files() As String
-        Dim anzahl As Integer
 
         checkColumn.Name = "X"
         checkColumn.HeaderText = "X"
@@ -173,7 +172,6 @@ Public Class FrmFeedback
         Me.DGVProtokolle.Columns(2).AutoSizeMode = DataGridViewAutoSizeColumnMode.DisplayedCells
         Me.DGVProtokolle.Columns(3).AutoSizeMode = DataGridViewAutoSizeColumnMode.DisplayedCells
 
-        anzahl = 0
         files = System.IO.Directory.GetFiles(dirpath, "*.txt")
         Dim file As String
 
@@ -185,7 +183,6 @@ Public Class FrmFeedback
             ' Values follow the column order; the date goes in as a Date, so the sort below is
             ' chronological, newest first.
             Me.DGVProtokolle.Rows.Add(0, filebez, CStr(FileLen(file)), dt)
-            anzahl += 1
         Next
         Me.DGVProtokolle.Sort(Me.DGVProtokolle.Columns("Datum"), System.ComponentModel.ListSortDirection.Descending)
     End Sub

@@ -118,12 +118,10 @@ Public Class frmHauptform
 
         Updatecheck.Silent = False
 
-        Dim Ergebnis As DialogResult
-
         Dim Update As New FrmCheckforUpdates
 
 
-        Ergebnis = Update.ShowDialog()
+        Update.ShowDialog()
         Update.Dispose()
 
     End Sub

@@ -69,7 +69,7 @@ Public Class frmLaenderliste
         sqltext = "INsert into LAENDER (BEZ) values (@BEZ);"
         cmd = New FbCommand(sqltext, FB_Tabellen)
         cmd.Parameters.AddWithValue("@BEZ", D_Info)
-        Dim result = FBExecuteQueryWithParameter(cmd).Result
+        FBExecuteQueryWithParameter(cmd)
         cmd.Dispose()
 
         ' Reloading gives a new table, so the columns, the check box and the sort are set up again.

@@ -24,7 +24,6 @@ Public Class frmLogin
     End Sub
     Private Sub frmLogin_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim BPVersionRegistry As String = ""
-        Dim BPVersionAsString As String = ""
         Dim BPVersionAsValue As String = ""
         ' The diagnostic button is shown only when IsIde returns True.
         cmdDiag.Visible = IsIde()
@@ -53,9 +52,8 @@ Public Class frmLogin
             Programm_beenden()
         End If
         BPVersionRegistry = BPVersion_Registry()
-        ' The registry value is split at the first bar: text before it is the display version, the
-        ' number after it is checked. For "x|6010", this gives "x" and "6010".
-        BPVersionAsString = Strings.Left(BPVersionRegistry, InStr(BPVersionRegistry, "|") - 1)
+        ' The registry value holds the display version and the version number, split by a bar; the
+        ' number after it is checked. For "x|6010", this gives "6010".
         BPVersionAsValue = Mid(BPVersionRegistry, InStr(BPVersionRegistry, "|") + 1)
         ' Val turns the part after the bar into a number, and the string literal is converted too,
         ' so the comparison is numeric: "5099" gives 5099, which is below 6001 and ends the
@@ -99,9 +97,6 @@ Public Class frmLogin
     Private Sub cmdOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         Dim BenutzerBerechtigungsbezeichnung As String = ""
         Dim BPDasiScriptStruct As FBDasiScriptStruct
-
-        Dim BPVersionRegistry As String = ""
-
 
         Dim DialogResult As System.Windows.Forms.DialogResult
         Dim BPProcessInfo As New ProcessStartInfo
@@ -168,9 +163,6 @@ Public Class frmLogin
                 MessageBox.Show(Meldung, "Lizenzablauf...", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, 0, False)
             End If
         End If
-        BPVersionRegistry = BPVersion_Registry()
-
-
         BPDasiScriptStruct.Datenbankdateiname = "SAHNE"
         BPDasiScriptStruct.ProgrammName = "SAHNE"
         FBDaSiScript_erstellen(BPDasiScriptStruct)

@@ -4,7 +4,6 @@ Partial Public Class frmOptionen
     Private Sub frmEinstellungen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim SelText As String = ""
         Dim Leer As String = "-----"
-        Dim SelNum As Integer = 0
         Dim Geschaeftsart As New List(Of String)
         Dim Geschaeft As String = ""
         Cursor.Current = Cursors.WaitCursor

@@ -35,7 +35,6 @@ Partial Public Class frmStatus
 
         Dim InfobBez As String
         Dim MeldeverfahrenExport As String
-        Dim MeldeverfahrenImport As String
         Dim insertCommand As FbCommand
 
         Dim worker As BackgroundWorker
@@ -58,14 +57,12 @@ Partial Public Class frmStatus
         Dim iTmpKz As Integer
         Dim iGeschaeftsart As Integer
         Dim auswtag As Integer
-        Dim ManIndexStatNrBez As Integer
 
         Dim HlpVgPosDatum As Date
         Dim ersteTagVergangenerMonat As Date
 
         Dim tmpStr As String
         Dim sTmp As String
-        Dim sAdrNr As String
 
         Dim iMaxDatensaetze As Integer
 
@@ -91,13 +88,10 @@ Partial Public Class frmStatus
         Dim FrWFak As Double
         Dim BaWFak As Double
 
-        Dim Betrag As IAutoBetragGrp
-
         WorkerHelper = New BGWProgress
 
         'Variablen initialisieren
         MeldeverfahrenExport = mdlFBDatenbank.FBGetDataSQLString("MeldeverfahrenExport", "BPPARAMETER", 0L, Nothing)
-        MeldeverfahrenImport = mdlFBDatenbank.FBGetDataSQLString("MeldeverfahrenImport", "BPPARAMETER", 0L, Nothing)
 
         InfobBez = mdlFBDatenbank.FBGetDataSQLString("INFOBLATTBEZEICHNUNG", "BPPARAMETER", 0L, Nothing)
         If InfobBez = "" Then
@@ -160,7 +154,6 @@ Partial Public Class frmStatus
         ArtSelURegion = mdlFBDatenbank.FBGetDataSQLString("ArtSelURegion", "BPPARAMETER", 0L, Nothing)
         szUrsprungsregion = ""
         auswtag = 0
-        ManIndexStatNrBez = 0
 
         'wird als Ursprungsregion übergeben
         szV_Ursprungsregion = mdlFBDatenbank.FBGetDataSQLString("I_BUNDESLAND", "BPPARAMETER", 0L, Nothing)
@@ -178,7 +171,6 @@ Partial Public Class frmStatus
         ArtGewStehtIn = mdlFBDatenbank.FBGetDataSQLString("ArtGewStehtIn", "BPPARAMETER", 0L, Nothing)
         EigenMasse = 0
         PositionsGewicht = 0
-        sAdrNr = ""
 
         'Gewicht in Einheit
         GewichtIn = mdlFBDatenbank.FBGetDataSQLString("ArtGewichtIn", "BPPARAMETER", 0L, Nothing).ToUpper
@@ -664,7 +656,7 @@ Partial Public Class frmStatus
                                 End Try
                                 insertCommand.Parameters.AddWithValue("@geschaeftsart", iGeschaeftsart)
                                 Try
-                                    insertCommand.Parameters.AddWithValue("@versendungsland", KdKz.ToString)
+                                    insertCommand.Parameters.AddWithValue("@versendungsland", KdKz)
                                 Catch ex As Exception
                                     mdlAllgemein.Protokoll.WriteErrorEntry("Fehler beim setzen vom Versendungsland: " & ex.Message)
                                 End Try
@@ -1039,7 +1031,7 @@ Abbruch_VORGANG:
                     End If
 
                     Try
-                        Betrag = BPHistory.Fields.Item("EPreisBG").GetEditObject(EditTyp.etBetrag)
+                        BPHistory.Fields.Item("EPreisBG").GetEditObject(EditTyp.etBetrag)
                     Catch ex As Exception
 
                     End Try
@@ -1116,7 +1108,7 @@ Abbruch_VORGANG:
                     End If
 
                     'Ursprungsregion Standard-Wert!
-                    szUrsprungsregion = szV_Ursprungsregion.ToString
+                    szUrsprungsregion = szV_Ursprungsregion
 
                     'Statistische Warennummer zu Import Artikeln
                     warennr = Replace(mdlAllgemein.StringNOTDBNull(BPArtikel.Fields.Item(ArtSelStatWarNr).Text, ""), " ", "").Trim

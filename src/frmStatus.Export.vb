@@ -4,7 +4,6 @@ Partial Public Class frmStatus
     'Das ist die Prozedur, die entscheidet, was bei Fortschrittsmeldungen passiert: 
     Private Sub BGWAuswertung_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BGWAuswertung.ProgressChanged
         ' Runs on the UI thread, so the label and progress bar can be changed here directly.
-        Dim MYBGW As System.ComponentModel.BackgroundWorker = CType(sender, System.ComponentModel.BackgroundWorker)
         Dim Progr As BGWProgress
         Dim Percent As Integer
 
@@ -98,14 +97,12 @@ Partial Public Class frmStatus
         Dim dWert As Double = 0
 
         Dim Check As Integer = 0
-        Dim LEN_Check As Integer = 0
 
 
         Dim Kennnummer As String
         ' Read once and written into every row.
         Kennnummer = FBGetDataSQLString("I_KENNNUMMER", "BPPARAMETER", 0, Nothing)
 
-        Dim VK As String = ""
 
         ' Demo cap: 37 records give Int(3.7) = 3, which is raised to 5. 250 records give 25, which
         ' is capped to 10. With a licence, ExportAnzahl stays equal to the record count.
@@ -121,7 +118,6 @@ Partial Public Class frmStatus
 
         End If
 
-        sqlString = "Select * from Meldung"
         FBFillDataset("Meldung", FBDataadapter_MELDUNG, "", "", "", Nothing, Nothing)
         Dim MyRow As DataRow
         Counter = 0
@@ -130,10 +126,8 @@ Partial Public Class frmStatus
                 ' Direction code: "1" for VERKEHRSRICHTUNG = "IM"; any other value, including
                 ' empty, gives "2".
                 ExportString = ExportString & """1"""
-                VK = "IMPORT"
             Else
                 ExportString = ExportString & """2"""
-                VK = "EXPORT"
             End If
             ExportString = ExportString & ";"
 
