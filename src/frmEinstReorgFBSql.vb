@@ -132,22 +132,22 @@ Public Class FrmEinstReorgFBSql
     End Sub
 
     Private Sub CmdCSVExportOrdner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCSVExportOrdner.Click
-        Dim z As New FolderBrowserDialog
+        Dim FBrowse As New FolderBrowserDialog
 
         Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
-        z.ShowNewFolderButton = True
+        FBrowse.ShowNewFolderButton = True
         If Len(txtSQL_FBCSVExportOrdner.Text) > 0 Then
             Try
-                z.SelectedPath = txtSQL_FBCSVExportOrdner.Text
+                FBrowse.SelectedPath = txtSQL_FBCSVExportOrdner.Text
             Catch ex As Exception
 
             End Try
         End If
         Cursor.Current = System.Windows.Forms.Cursors.Default
-        If z.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            txtSQL_FBCSVExportOrdner.Text = z.SelectedPath
+        If FBrowse.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            txtSQL_FBCSVExportOrdner.Text = FBrowse.SelectedPath
         End If
-        z.Dispose()
+        FBrowse.Dispose()
     End Sub
 
     Private Sub CmdVorschau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVorschau.Click

@@ -7,7 +7,7 @@ Public Class frmLaenderliste
 
     Private Sub frmLaenderliste_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim n As Integer
-        Dim l As String
+        Dim Spaltenname As String
 
         ' Sorted by the ISO code in the query, not in the grid: under Mono a grid sorted on a column
         ' copies an edit of that column into the rows it moves past.
@@ -16,8 +16,8 @@ Public Class frmLaenderliste
         dgvLaender.DataSource = FBDataset.Tables("LAender")
 
         For n = 0 To dgvLaender.Columns.Count - 1
-            l = UCase(dgvLaender.Columns(n).Name)
-            If (l = "ID" Or l = "ISTMELDELAND") Then
+            Spaltenname = UCase(dgvLaender.Columns(n).Name)
+            If (Spaltenname = "ID" Or Spaltenname = "ISTMELDELAND") Then
                 dgvLaender.Columns(n).Visible = False 'ID-SPALTE AUSBLENDEN
             Else
                 dgvLaender.Columns(n).Visible = True
@@ -53,13 +53,13 @@ Public Class frmLaenderliste
     End Sub
 
     Private Sub cmdNeu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNeu.Click
-        Dim D_Info As String = ""
+        Dim Landname As String = ""
         Dim sqltext As String = ""
         Dim cmd As FbCommand
 
-        D_Info = InputBox("Geben Sie den Namen des Landes ein.", "Land?", "", -1, -1)
+        Landname = InputBox("Geben Sie den Namen des Landes ein.", "Land?", "", -1, -1)
         ' Cancel and an empty entry both return "", so nothing is inserted.
-        If D_Info = "" Then Exit Sub
+        If Landname = "" Then Exit Sub
 
         ' Grid edits are written first, so they are not lost when the table is reloaded below.
         Me.BindingContext(dgvLaender.DataSource).EndCurrentEdit()
@@ -68,7 +68,7 @@ Public Class frmLaenderliste
 
         sqltext = "INsert into LAENDER (BEZ) values (@BEZ);"
         cmd = New FbCommand(sqltext, FB_Tabellen)
-        cmd.Parameters.AddWithValue("@BEZ", D_Info)
+        cmd.Parameters.AddWithValue("@BEZ", Landname)
         FBExecuteQueryWithParameter(cmd)
         cmd.Dispose()
 

@@ -1,7 +1,7 @@
 Partial Public Class frmOptionen
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmEinstellungen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmOptionen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim SelText As String = ""
         Dim Leer As String = "-----"
         Dim Geschaeftsart As New List(Of String)

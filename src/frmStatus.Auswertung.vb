@@ -17,13 +17,13 @@ Partial Public Class frmStatus
         Dim GewichtIn As String
         Dim ArtGewStehtIn As String
         Dim LocFehlerEintrag As String
-        Dim YNBesondererVorgang As Boolean
+        Dim NurMitUstdID As Boolean
 
         'Fehler Kennzeichen bei der Artikelauswertung!
         Dim YNFehlerWarennum, IMFehlerUsprReg, IMFehlerUsprLand, GW_IsError As Boolean
 
         Dim EigenMasse As Double
-        Dim PositionsGewicht As Double
+        Dim Positionsmenge As Double
         Dim Rechnungswert As Double
         Dim MasseinheitWert As Double
 
@@ -45,7 +45,7 @@ Partial Public Class frmStatus
         Dim ArtSelURegion As String
 
         Dim artNr As String
-        Dim AdressNR As String
+        Dim Auswertjahr As String
 
         Dim j As Integer
         Dim jahr As Integer
@@ -54,15 +54,15 @@ Partial Public Class frmStatus
         Dim iPosNum As Integer
         Dim iPosNumImport As Integer
 
-        Dim iTmpKz As Integer
+        Dim Vorgangart As Integer
         Dim iGeschaeftsart As Integer
         Dim auswtag As Integer
 
-        Dim HlpVgPosDatum As Date
+        Dim Pruefdatum As Date
         Dim ersteTagVergangenerMonat As Date
 
-        Dim tmpStr As String
-        Dim sTmp As String
+        Dim Auswertmonat As String
+        Dim Vorgangfilter As String
 
         Dim iMaxDatensaetze As Integer
 
@@ -75,10 +75,10 @@ Partial Public Class frmStatus
         Dim LIEMPFAENGER As String
         Dim REEMPFAENGER As String
 
-        Dim idArt As Long
+        Dim StammdatenID As Long
 
-        Dim costInternCheck As String
-        Dim costInternind As Integer
+        Dim Ziffern As String
+        Dim Zeichenposition As Integer
 
         Dim Land As Integer
         Dim Landkennzeichen As String
@@ -104,28 +104,28 @@ Partial Public Class frmStatus
         End If
 
         'variablen setzen
-        tmpStr = mdlFBDatenbank.FBGetDataSQLString("AUSWERTMONAT", "BPPARAMETER", 0L, Nothing)
-        AdressNR = mdlFBDatenbank.FBGetDataSQLString("AUSWERTJAHR", "BPPARAMETER", 0L, Nothing)
+        Auswertmonat = mdlFBDatenbank.FBGetDataSQLString("AUSWERTMONAT", "BPPARAMETER", 0L, Nothing)
+        Auswertjahr = mdlFBDatenbank.FBGetDataSQLString("AUSWERTJAHR", "BPPARAMETER", 0L, Nothing)
         ' Val returns 0 for empty text or text that does not start with digits. The calendar calls
         ' below need a year in the calendar's valid range.
-        jahr = CInt(Val(AdressNR))
+        jahr = CInt(Val(Auswertjahr))
 
         ersteTagVergangenerMonat = Now()
 
         iAnzahlVorgaenge = 0
         iMaxDatensaetze = 0
 
-        HlpVgPosDatum = Now()
+        Pruefdatum = Now()
 
         'Zurücksetzen der Vorgangart auf 0
-        iTmpKz = 0
+        Vorgangart = 0
         iGeschaeftsart = 0
 
         sKUBezeich = ""
         KdKz = ""
         Land = 0
         Landkennzeichen = ""
-        costInternind = 0
+        Zeichenposition = 0
         SQLBefehl = ""
         SQLStrToID = ""
 
@@ -166,11 +166,11 @@ Partial Public Class frmStatus
         LIEMPFAENGER = ""
         REEMPFAENGER = ""
 
-        sTmp = mdlFBDatenbank.FBGetDataSQLString("VORGANGFILTER", "BPPARAMETER", 0L, Nothing)
+        Vorgangfilter = mdlFBDatenbank.FBGetDataSQLString("VORGANGFILTER", "BPPARAMETER", 0L, Nothing)
         'Gewicht steht in Feld
         ArtGewStehtIn = mdlFBDatenbank.FBGetDataSQLString("ArtGewStehtIn", "BPPARAMETER", 0L, Nothing)
         EigenMasse = 0
-        PositionsGewicht = 0
+        Positionsmenge = 0
 
         'Gewicht in Einheit
         GewichtIn = mdlFBDatenbank.FBGetDataSQLString("ArtGewichtIn", "BPPARAMETER", 0L, Nothing).ToUpper
@@ -179,14 +179,14 @@ Partial Public Class frmStatus
         besondereMasseinheit = mdlFBDatenbank.FBGetDataSQLString("ArtBesMass", "BPPARAMETER", 0L, Nothing)
 
         'Nur Übernehmen wenn UstdID gefüllt
-        YNBesondererVorgang = mdlFBDatenbank.FBGetDataSQLBoolean("EXPORTNURMITUSTDID", "BPPARAMETER", 0L, Nothing)
+        NurMitUstdID = mdlFBDatenbank.FBGetDataSQLBoolean("EXPORTNURMITUSTDID", "BPPARAMETER", 0L, Nothing)
 
         'Anzahl übernommener Datensätze (Demo-Version)
         iPosNum = 0
         iPosNumImport = 0
 
-        costInternCheck = "0123456789"
-        idArt = 0
+        Ziffern = "0123456789"
+        StammdatenID = 0
         MasseinheitWert = 0
         FrWFak = 1
         BaWFak = 1
@@ -198,7 +198,7 @@ Partial Public Class frmStatus
         mdlAllgemein.Protokoll.WriteEntry("Auswertung gestartet." & vbCrLf, ProtokollEbene.Oberste)
 
         'Bestimmen des ersten Monatstages!
-        Select Case tmpStr.ToUpper
+        Select Case Auswertmonat.ToUpper
             Case "JANUAR"
                 Anzahl_Tage = System.Globalization.CultureInfo.CurrentCulture.Calendar.GetDaysInMonth(jahr, 1)
                 ' CDate parses with the current culture. This string depends on day-first order,
@@ -275,28 +275,28 @@ Partial Public Class frmStatus
                     If Vorgangcheck1 = False Then
                         Continue For
                     End If
-                    iTmpKz = Vorgangart1
+                    Vorgangart = Vorgangart1
                     iGeschaeftsart = GEschaeftsart1
                     Meldung = "***************************" & vbCrLf & "Exportierte Waren: Vorgangart: " & Vorgangart1 & " wird geprüft."
                 Case 2
                     If Vorgangcheck2 = False Then
                         Continue For
                     End If
-                    iTmpKz = Vorgangart2
+                    Vorgangart = Vorgangart2
                     iGeschaeftsart = GEschaeftsart2
                     Meldung = "***************************" & vbCrLf & "Exportierte Waren: Vorgangart: " & Vorgangart2 & " wird geprüft."
                 Case 3
                     If Vorgangcheck3 = False Then
                         Continue For
                     End If
-                    iTmpKz = Vorgangart3
+                    Vorgangart = Vorgangart3
                     iGeschaeftsart = GEschaeftsart3
                     Meldung = "***************************" & vbCrLf & "Exportierte Waren: Vorgangart: " & Vorgangart3 & " wird geprüft."
                 Case 4
                     If Vorgangcheck4 = False Then
                         Continue For
                     End If
-                    iTmpKz = Vorgangart4
+                    Vorgangart = Vorgangart4
                     iGeschaeftsart = GEschaeftsart4
                     Meldung = "***************************" & vbCrLf & "Exportierte Waren: Vorgangart: " & Vorgangart4 & " wird geprüft."
             End Select
@@ -305,25 +305,25 @@ Partial Public Class frmStatus
 
             For auswtag = 1 To Anzahl_Tage
 
-                HlpVgPosDatum = DateAdd(DateInterval.Day, auswtag, ersteTagVergangenerMonat)
+                Pruefdatum = DateAdd(DateInterval.Day, auswtag, ersteTagVergangenerMonat)
 
                 BPVorgangarchiv.Indices("ArtDat").Select()
                 BPVorgangarchiv.SetKey()
-                BPVorgangarchiv_Art.AsInteger = iTmpKz
+                BPVorgangarchiv_Art.AsInteger = Vorgangart
                 ' The key date is built as d.m.yyyy without leading zeros, for example 5.3.2024.
-                BPVorgangarchiv_Dat.AsString = DateAndTime.Day(HlpVgPosDatum) & "." & Month(HlpVgPosDatum) & "." & Year(HlpVgPosDatum)
+                BPVorgangarchiv_Dat.AsString = DateAndTime.Day(Pruefdatum) & "." & Month(Pruefdatum) & "." & Year(Pruefdatum)
 
                 ' Both key fields, Art and date, must match. A day without a document of this kind
                 ' goes to the Else branch.
                 BPVorgangarchiv.KeyFieldCount = 2
-                Meldung = "Prüfdatum: " & HlpVgPosDatum
+                Meldung = "Prüfdatum: " & Pruefdatum
                 mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
                 If BPVorgangarchiv.GotoKey() Then
 
                     ' Read forward from the key while the record still has the same Vorgangart and
                     ' the same archive date. The first record that differs ends this day.
-                    Do While mdlAllgemein.IntegerNotDBNull(BPVorgangarchiv_Art.Value, 0) = iTmpKz And mdlAllgemein.DateNOTDBNull(BPVorgangarchiv_Dat.Value, #1/1/1900#) = HlpVgPosDatum And Not BPVorgangarchiv.Eof
+                    Do While mdlAllgemein.IntegerNotDBNull(BPVorgangarchiv_Art.Value, 0) = Vorgangart And mdlAllgemein.DateNOTDBNull(BPVorgangarchiv_Dat.Value, #1/1/1900#) = Pruefdatum And Not BPVorgangarchiv.Eof
                         vVorgang = mdlAllgemein.StringNOTDBNull(BPVorgangarchiv_Belegnr.Text, "")
                         Meldung = "Vorgang gefunden: " & vVorgang & " - " & mdlAllgemein.StringNOTDBNull(bpvorgangarchiv_ReNa1.Text, "") & " - " & mdlAllgemein.StringNOTDBNull(bpvorgangarchiv_ReNa2.Text, "")
                         mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
@@ -472,7 +472,7 @@ Partial Public Class frmStatus
 
                             ' With EXPORTNURMITUSTDID set, documents whose UStId is empty or only
                             ' blanks are skipped.
-                            If YNBesondererVorgang = True Then
+                            If NurMitUstdID = True Then
                                 If Trim(mdlAllgemein.StringNOTDBNull(BPVorgangArchiv_UStId.Text, "")) = "" Then
                                     Meldung = "Es sollen nur Vorgänge übernommen werden, die eine UstdID hinterlegt haben - bei diesem Vorgang ist das nicht der Fall."
                                     mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
@@ -662,7 +662,7 @@ Partial Public Class frmStatus
                                 End Try
                                 ' The archive date that was used as the key is stored as
                                 ' Prüfdatum.
-                                insertCommand.Parameters.AddWithValue("@pruefdatum", HlpVgPosDatum)
+                                insertCommand.Parameters.AddWithValue("@pruefdatum", Pruefdatum)
                                 Try
                                     ' The address number of the document is stored as Lieferant.
                                     insertCommand.Parameters.AddWithValue("@lieferant", mdlAllgemein.StringNOTDBNull(BPVorgangarchiv.Fields.Item("AdrNr").Text, ""))
@@ -686,12 +686,12 @@ Partial Public Class frmStatus
                                         Meldung = "Die Warennummer ist leer!"
                                         mdlAllgemein.Protokoll.WriteErrorEntry(Meldung)
                                     Else
-                                        costInternCheck = "1234567890"
+                                        Ziffern = "1234567890"
                                         ' Every character must be a digit 0 to 9. The first
                                         ' character that is not a digit flags the number and stops
                                         ' the scan.
-                                        For costInternind = 1 To Len(warennr)
-                                            If InStr(costInternCheck, Mid(warennr, costInternind, 1)) = 0 Then
+                                        For Zeichenposition = 1 To Len(warennr)
+                                            If InStr(Ziffern, Mid(warennr, Zeichenposition, 1)) = 0 Then
                                                 YNFehlerWarennum = True
                                                 Meldung = "Ungültige Zeichen gefunden in der gefunden Warennummer: " & warennr
                                                 mdlAllgemein.Protokoll.WriteErrorEntry(Meldung)
@@ -718,9 +718,9 @@ Partial Public Class frmStatus
                                         ' inside the SQL string literal. An ID of 0 means the
                                         ' Stammdaten lookup found no match.
                                         SQLStrToID = "Select ID from Stammdaten where stammdaten.warennr='" & Replace(warennr, "'", "''") & "';"
-                                        idArt = mdlFBDatenbank.FBGetIDVALUE(SQLStrToID, Nothing)
+                                        StammdatenID = mdlFBDatenbank.FBGetIDVALUE(SQLStrToID, Nothing)
 
-                                        If idArt = 0 Then
+                                        If StammdatenID = 0 Then
                                             YNFehlerWarennum = True
                                             ' For 99999999 the flag is still set, but nothing is
                                             ' logged here and no artikelfehler row is written
@@ -781,12 +781,12 @@ Partial Public Class frmStatus
                                 ' read.
                                 If Not GW_IsError Then
                                     EigenMasse = 0
-                                    PositionsGewicht = mdlAllgemein.DoubleNOTDBNull(BPVorgangpositionArchiv.Fields.Item("Mge").Value, 0.0)
+                                    Positionsmenge = mdlAllgemein.DoubleNOTDBNull(BPVorgangpositionArchiv.Fields.Item("Mge").Value, 0.0)
 
-                                    If PositionsGewicht = 0 Then
+                                    If Positionsmenge = 0 Then
                                         Meldung = "Keine Menge bei der Vorgangposition gefunden. Menge = 0"
                                     Else
-                                        Meldung = "Menge gefunden: " & PositionsGewicht.ToString
+                                        Meldung = "Menge gefunden: " & Positionsmenge.ToString
                                     End If
 
                                     mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
@@ -804,11 +804,11 @@ Partial Public Class frmStatus
                                             mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                             GW_IsError = True
                                         Else
-                                            Meldung = "Gewicht in Artikel: GEWICHT: " & EigenMasse.ToString & " - Menge: " & PositionsGewicht.ToString
+                                            Meldung = "Gewicht in Artikel: GEWICHT: " & EigenMasse.ToString & " - Menge: " & Positionsmenge.ToString
                                         End If
 
                                         mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
-                                        EigenMasse = PositionsGewicht * EigenMasse
+                                        EigenMasse = Positionsmenge * EigenMasse
                                         Meldung = "Übernommenes Gewicht: " & EigenMasse.ToString
                                         mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                     Else
@@ -817,12 +817,12 @@ Partial Public Class frmStatus
                                             Meldung = "Kein Gewicht gefunden beim Artikel (Selektionsfeld: " & ArtGewStehtIn & ")"
                                             GW_IsError = True
                                         Else
-                                            Meldung = "Gewicht in Selektionsfeld: GEWICHT: " & EigenMasse.ToString & " - Menge: " & PositionsGewicht.ToString
+                                            Meldung = "Gewicht in Selektionsfeld: GEWICHT: " & EigenMasse.ToString & " - Menge: " & Positionsmenge.ToString
                                         End If
 
                                         mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
-                                        EigenMasse = PositionsGewicht * EigenMasse
+                                        EigenMasse = Positionsmenge * EigenMasse
                                         Meldung = "Übernommenes Gewicht: " & EigenMasse.ToString
                                         mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                                     End If
@@ -849,7 +849,7 @@ Partial Public Class frmStatus
                                     Meldung += EigenMasse.ToString & " KG"
                                 Else
                                     EigenMasse = 0
-                                    PositionsGewicht = mdlAllgemein.DoubleNOTDBNull(BPVorgangpositionArchiv.Fields.Item("Mge").Value, 0.0)
+                                    Positionsmenge = mdlAllgemein.DoubleNOTDBNull(BPVorgangpositionArchiv.Fields.Item("Mge").Value, 0.0)
                                     Meldung = "Den Artikel gibt es nicht - es kann kein Gewicht geholt werden."
                                 End If
                                 mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
@@ -865,8 +865,8 @@ Partial Public Class frmStatus
                                         Meldung = "Masseinheit: Mge der jew. Pos. in Stk * Gewicht --> " & MasseinheitWert.ToString
                                         insertCommand.Parameters.AddWithValue("@masseinheit", MasseinheitWert)
                                     Case Else
-                                        Meldung = "Masseinheit: " & besondereMasseinheit & " --> Menge: " & Math.Round(PositionsGewicht, 0)
-                                        insertCommand.Parameters.AddWithValue("@masseinheit", Math.Round(PositionsGewicht, 0))
+                                        Meldung = "Masseinheit: " & besondereMasseinheit & " --> Menge: " & Math.Round(Positionsmenge, 0)
+                                        insertCommand.Parameters.AddWithValue("@masseinheit", Math.Round(Positionsmenge, 0))
                                 End Select
 
                                 mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
@@ -989,17 +989,17 @@ Abbruch_VORGANG:
 
         BPAdressen.Indices("Nr").Select()
 
-        HlpVgPosDatum = DateAdd(DateInterval.Day, -1, ersteTagVergangenerMonat)
+        Pruefdatum = DateAdd(DateInterval.Day, -1, ersteTagVergangenerMonat)
         For auswtag = 1 To Anzahl_Tage
-            HlpVgPosDatum = DateAdd(DateInterval.Day, auswtag, ersteTagVergangenerMonat)
+            Pruefdatum = DateAdd(DateInterval.Day, auswtag, ersteTagVergangenerMonat)
 
-            Meldung = "Prüfdatum: " & HlpVgPosDatum
+            Meldung = "Prüfdatum: " & Pruefdatum
             mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
             BPHistory.SetKey()
             BPHistory.KeyFieldCount = 1
             ' The date is given as text for the key. The loop below reads records until this text
             ' no longer matches the day.
-            BPHistory_Dat.AsString = HlpVgPosDatum
+            BPHistory_Dat.AsString = Pruefdatum
 
             If Not BPHistory.GotoKey Then
                 Meldung = "Kein Vorgang an diesem Tag gefunden."
@@ -1008,7 +1008,7 @@ Abbruch_VORGANG:
                 Meldung = "An diesem Tag wurden Vorgänge gefunden."
                 mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 
-                Do While Not BPHistory.Eof And BPHistory_Dat.AsString = HlpVgPosDatum
+                Do While Not BPHistory.Eof And BPHistory_Dat.AsString = Pruefdatum
 
                     IMFehlerUsprLand = False
                     YNFehlerWarennum = False
@@ -1022,8 +1022,8 @@ Abbruch_VORGANG:
                     mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                     ' VORGANGFILTER is a prefix of the document number, compared
                     ' case-insensitively. An empty filter keeps every document.
-                    If sTmp <> "" Then
-                        If Not vVorgang.ToUpper.StartsWith(sTmp.ToUpper) Then
+                    If Vorgangfilter <> "" Then
+                        If Not vVorgang.ToUpper.StartsWith(Vorgangfilter.ToUpper) Then
                             Meldung = "Ein Vorgang wurde gefunden - er passt aber nicht zum Vorgangfilter - der Vorgang wird nicht übernommen."
                             mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                             GoTo Abbruch_VORGANGARCHIV_INNER
@@ -1119,9 +1119,9 @@ Abbruch_VORGANG:
                     Else
                         ' As in the export check, blanks were removed first. Numbers shorter than
                         ' 8 digits are not flagged here.
-                        costInternCheck = "1234567890"
-                        For costInternind = 1 To Len(warennr)
-                            If InStr(costInternCheck, Mid(warennr, costInternind, 1)) = 0 Then
+                        Ziffern = "1234567890"
+                        For Zeichenposition = 1 To Len(warennr)
+                            If InStr(Ziffern, Mid(warennr, Zeichenposition, 1)) = 0 Then
                                 YNFehlerWarennum = True
                                 Meldung = "Ungültige Zeichen gefunden in der gefunden Warennummer: " & warennr
                                 mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
@@ -1136,8 +1136,8 @@ Abbruch_VORGANG:
                         End If
 
                         SQLStrToID = "Select ID from Stammdaten where stammdaten.warennr='" & Replace(warennr, "'", "''") & "';"
-                        idArt = mdlFBDatenbank.FBGetIDVALUE(SQLStrToID, Nothing)
-                        If idArt = 0 Then
+                        StammdatenID = mdlFBDatenbank.FBGetIDVALUE(SQLStrToID, Nothing)
+                        If StammdatenID = 0 Then
                             YNFehlerWarennum = True
                             Meldung = "Kann die stat. Warennummer in den Stammdaten nicht finden."
                             mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
@@ -1184,7 +1184,7 @@ Abbruch_VORGANG:
                     ' numeric Geschäftsart of the Vorgangart.
                     insertCommand.Parameters.AddWithValue("@geschaeftsart", "IM")
                     insertCommand.Parameters.AddWithValue("@warennummer", warennr)
-                    insertCommand.Parameters.AddWithValue("@pruefdatum", HlpVgPosDatum)
+                    insertCommand.Parameters.AddWithValue("@pruefdatum", Pruefdatum)
                     insertCommand.Parameters.AddWithValue("@Lieferant", mdlAllgemein.StringNOTDBNull(BPHistory_AdrNr.Text, ""))
 
                     'BPHistory_GPreisNT: Gesamtpreis netto
@@ -1196,7 +1196,7 @@ Abbruch_VORGANG:
 
                     Meldung = "Gefundene Menge: " & mdlAllgemein.DoubleNOTDBNull(BPHistory_BuchMge.Value, 0.0).ToString
                     mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
-                    PositionsGewicht = mdlAllgemein.DoubleNOTDBNull(BPHistory_BuchMge.Value, 0.0)
+                    Positionsmenge = mdlAllgemein.DoubleNOTDBNull(BPHistory_BuchMge.Value, 0.0)
 
                     If ArtGewStehtIn.ToUpper.StartsWith("GEW") Then
                         ' With a "GEW" setting, the quantity is multiplied by the article weight
@@ -1210,8 +1210,8 @@ Abbruch_VORGANG:
                             mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
                             GW_IsError = True
                         End If
-                        Meldung = "Gewicht steht im Selektionsfeld: " & EigenMasse.ToString & " gefundene Buchungsmenge: " & PositionsGewicht.ToString & vbCrLf
-                        EigenMasse = PositionsGewicht * EigenMasse
+                        Meldung = "Gewicht steht im Selektionsfeld: " & EigenMasse.ToString & " gefundene Buchungsmenge: " & Positionsmenge.ToString & vbCrLf
+                        EigenMasse = Positionsmenge * EigenMasse
                         Meldung += "Übernommenes Gewicht: " & EigenMasse.ToString
 
                         mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
@@ -1239,8 +1239,8 @@ Abbruch_VORGANG:
                             Meldung = "Masseinheit: Mge der jew. Pos. in Stk * Gewicht --> " & EigenMasse.ToString
                             insertCommand.Parameters.AddWithValue("@masseinheit", EigenMasse)
                         Case Else
-                            Meldung = "Masseinheit: " & besondereMasseinheit & " --> Besondere Masseinheit (Menge): " & PositionsGewicht
-                            insertCommand.Parameters.AddWithValue("@masseinheit", PositionsGewicht)
+                            Meldung = "Masseinheit: " & besondereMasseinheit & " --> Besondere Masseinheit (Menge): " & Positionsmenge
+                            insertCommand.Parameters.AddWithValue("@masseinheit", Positionsmenge)
                     End Select
                     mdlAllgemein.Protokoll.WriteEntryProcedure(Meldung, ProtokollEbene.Oberste)
 

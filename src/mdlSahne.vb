@@ -62,17 +62,17 @@ Module mdlSahne
     Public Sub FB_Database_Connectionstring()
         FBcsb = New FbConnectionStringBuilder
         Dim INIDatei As String = CommonAppDataFolder & "\Datenbank\Sahne.INI"
-        Dim Severvariante As String = ""
+        Dim Servervariante As String = ""
         Dim DatenbankAlias As String = ""
         If IO.File.Exists(INIDatei) = False Then
-            Severvariante = "EMBEDDED"
+            Servervariante = "EMBEDDED"
             Protokoll.WriteEntry("FB_Database_Connectionstring: Datenbankzugriff erfolgt über Embedded Database", ProtokollEbene.Oberste)
         Else
             Dim INIAccess As New INIAccess
             FBserver = INIAccess.INIRead(INIDatei, "Database", "FBServer", "")
             DatenbankAlias = INIAccess.INIRead(INIDatei, "Database", "DATABASEALIAS", "")
             If FBserver = "" Then
-                Severvariante = "EMBEDDED"
+                Servervariante = "EMBEDDED"
                 Protokoll.WriteEntry("FB_Database_Connectionstring: Ini Datei gefunden - aber kein Datenbankserver hinterlegt. " & _
                                      "Datenbankzugriff erfolgt über Embedded Database", ProtokollEbene.Oberste)
             Else
@@ -97,11 +97,11 @@ Module mdlSahne
                         Programm_Abbruch()
                     End If
                 End Try
-                Severvariante = "SERVER"
+                Servervariante = "SERVER"
             End If
         End If
 
-        If Severvariante = "SERVER" Then
+        If Servervariante = "SERVER" Then
             'Datenbank am Server:
             If DatenbankAlias = "" Then DatenbankAlias = "Sahne"
             FBcsb.Database = DatenbankAlias
